@@ -1,0 +1,479 @@
+Partial Public Class Main
+    Inherits System.Windows.Forms.Form
+
+    'Global variables for procedures in this file
+
+#Region " Laying on Hands "
+
+
+    ''' <summary>
+    ''' Adds one beneficiary with a share of the estate residue to beneficiariesLB. totalPercentage
+    ''' keeps the running sum of accepted shares, and this method never lets it go over 100.
+    ''' </summary>
+    Private Sub addEstateBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles addEstateBtn.Click
+
+        'Since beneficiaries can add percentages to the residue of their share, I've tracked
+        ' The the total amount of allocation so that it doesn't go over 100% and also handle
+        'not being tyo far under 100%
+
+        Dim primaryBeneficiaryName As String = primaryBeneficiaryNameRTB.Text.ToString
+        Dim primaryBeneficiaryAddress As String = primaryBeneficiaryAddressRTB.Text.ToString
+        Dim priBenPercent As String = percentageResidue.Text.ToString
+        Dim purpose As String = residuePurposeRTB.Text.ToString
+
+        ' percentageError is a class field, so it is cleared at the start of every click.
+        percentageError = False
+
+        ' Check for Percentage variable is null (it'll be empty if there's no percentage in there)
+
+        If percentageResidue.Text.ToString <> "" Then
+            ' The text is converted to Integer implicitly. The result stays in the percentage
+            ' field so the rollbacks and messages below can read it.
+            percentage = percentageResidue.Text()
+
+            'Make sure the percentage added (or to be added ) isn't 0
+            If percentage = 0 Then
+                percentageError = True
+            End If
+
+            '  Make sure the first costasis doesn't happen
+            If percentage > 100 Then
+                ' Shares over 100 are rejected before totalPercentage is touched. Otherwise the
+                ' share is added only if the sum stays at or under 100. With a total of 60, an
+                ' entry of 50 gives 110 and is refused, leaving 60.
+                percentageError = True
+            Else
+
+                'Check if there's a total set yet
+                If totalPercentage = 0 Then
+
+                    'Yup, first one in
+                    totalPercentage = percentage
+
+                Else
+
+                    'Check if the current total plus this percentage is more than 100
+                    If totalPercentage + percentage > 100 Then
+
+                        'Yup, don't let this go through
+                        percentageError = True
+                    Else
+
+                        'Nope, go ahead and add this to the total percentage
+                        totalPercentage += percentage
+
+                        'Make sure this worked by resetting the percentageError to false
+                        percentageError = False
+
+                    End If ' totalPercentage + percentage > 100
+                End If 'totalPercentage = 0
+            End If ' percentage > 100
+        End If ' percentageResidue.Text <> ""
+
+        'Make sure there isn't an error in the percentage
+        ' if there is, percentageError will be True - you can add people without an allocation,
+        'but you can't leave an allocation for more people than 100%
+        If percentageError = False Then
+            If primaryBeneficiaryNameRTB.Text.ToString = "" Then
+                'Take back the percentage counted for this entry since it isn't added
+                If priBenPercent <> "" Then
+                    ' The share was already added to totalPercentage above before the name was
+                    ' checked, so it is taken back here. For example, a total of 40 plus an entry
+                    ' of 30 becomes 70, and returns to 40 when the name is empty.
+                    totalPercentage -= percentage
+                End If
+                MessageBox.Show(My.Resources.BeneficiaryNameError, My.Resources.BeneficiaryErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                If primaryBeneficiaryNameRTB.CanFocus Then
+                    primaryBeneficiaryNameRTB.Focus()
+                End If
+            ElseIf primaryBeneficiaryAddressRTB.Text.ToString = "" Then
+                'Take back the percentage counted for this entry since it isn't added
+                If priBenPercent <> "" Then
+                    ' This is the same rollback as for a missing name: the share counted above is
+                    ' subtracted so the total matches the entries actually in the list.
+                    totalPercentage -= percentage
+                End If
+                MessageBox.Show(My.Resources.BeneficiaryAddressError, My.Resources.BeneficiaryErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                If primaryBeneficiaryAddressRTB.CanFocus Then
+                    primaryBeneficiaryAddressRTB.Focus()
+                End If
+            ElseIf percentageResidue.Text.ToString = "" Then
+                ' No share was counted when the percentage text is empty, so there is nothing to
+                ' roll back. An entry cannot be added without a percentage.
+                MessageBox.Show(My.Resources.BeneficiaryPercentageError, My.Resources.BeneficiaryErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                If percentageResidue.CanFocus Then
+                    percentageResidue.Focus()
+                End If
+            Else
+
+                ' The running total is shown only once an entry is accepted. A rejected entry
+                ' leaves the display unchanged.
+                totalAllocatedTB.Text = totalPercentage
+
+                'Add No Restrictions message since there isn't one entered
+                If purpose.ToString = "" Then
+                    ' An empty purpose is replaced by the RestrictionsMsg resource so every list
+                    ' item has four parts, as "name | address | 25% | purpose".
+                    purpose = My.Resources.RestrictionsMsg
+                End If
+
+                'create variable to add to the listbox
+
+                specificGift = primaryBeneficiaryName & " | " & primaryBeneficiaryAddress & " | " & priBenPercent & "% | " & purpose
+
+                'Write this entry to the Specific Gifts list
+                beneficiariesLB.Items.Add(specificGift)
+
+                ' The inputs are cleared after the entry is listed. Its share stays counted in
+                ' totalPercentage.
+                primaryBeneficiaryNameRTB.Clear()
+                primaryBeneficiaryAddressRTB.Clear()
+                residuePurposeRTB.Clear()
+                percentageResidue.Clear()
+
+                'focus on beneficiary name
+                If primaryBeneficiaryNameRTB.CanFocus Then
+                    primaryBeneficiaryNameRTB.Focus()
+                End If
+
+                'if the total percentage is 100%, stop the beneficiary accumulation
+                If totalPercentage = 100 Then
+                    ' Reaching exactly 100 disables the entry fields. This method never enables
+                    ' them again, and clearEstateBtn_Click only clears them.
+                    MessageBox.Show(My.Resources.EstateResidueAllocationMsg, "Estate Residue", _
+                                    MessageBoxButtons.OK, MessageBoxIcon.Information)
+
+                    primaryBeneficiaryNameRTB.Enabled = False
+                    primaryBeneficiaryAddressRTB.Enabled = False
+                    residuePurposeRTB.Enabled = False
+                    percentageResidue.Enabled = False
+
+                End If
+
+            End If
+
+        Else
+            ' percentageError is only set when the percentage text was not empty, so percentage
+            ' here is this click's value. Zero gets its own message. Any other value was over 100
+            ' or would push the total past 100.
+            If percentage = 0 Then
+
+                'percentage of 0 is not valid - error message
+                MessageBox.Show(My.Resources.EstateResidue0Error, My.Resources.HdrEstateResidue, _
+                                MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                percentageResidue.Clear()
+                percentageResidue.Focus()
+
+            Else
+                MessageBox.Show(My.Resources.EstateResidue100ErrorMsg, My.Resources.HdrEstateResidue, _
+                                MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            End If
+            percentageResidue.Clear()
+            percentageResidue.Focus()
+        End If
+
+        'Reset percentageError to False in case it's goten corrupted in the course of the above
+        percentageError = False
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Clearing only empties the inputs. totalPercentage is left alone because a typed share is
+    ''' counted only when Add accepts the entry.
+    ''' </summary>
+    Private Sub clearEstateBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles clearEstateBtn.Click
+        primaryBeneficiaryNameRTB.Clear()
+        primaryBeneficiaryAddressRTB.Clear()
+        percentageResidue.Clear()
+        residuePurposeRTB.Clear()
+        If primaryBeneficiaryNameRTB.CanFocus Then
+            primaryBeneficiaryNameRTB.Focus()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Checks every required field in turn. Each check runs whatever the earlier ones found, so one
+    ''' click can show several message boxes, and the last failing field keeps the selected tab and
+    ''' focus.
+    ''' </summary>
+    Private Sub checkAyDataBtn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        'Final passed variable to move on to the next step
+        Dim passed As Integer = 0
+
+        'Start with the testator's information
+
+        'Your name
+        If FullNameRTB.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.DataCheckNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            ' Errors in the testator's details select tab 1, executor errors tab 2 and guardian
+            ' errors tab 4.
+            TabControl1.SelectTab(1)
+            If FullNameRTB.CanFocus Then
+                FullNameRTB.Focus()
+            End If
+        Else
+            passed += 1
+        End If
+
+        'Your street address
+        If AddressRTB1.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.DataCheckAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TabControl1.SelectTab(1)
+            If AddressRTB1.CanFocus Then
+                AddressRTB1.Focus()
+            End If
+        Else
+            passed += 1
+        End If
+
+        'your city
+        If Address2RTB.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.DataCheckCityError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TabControl1.SelectTab(1)
+            If Address2RTB.CanFocus Then
+                Address2RTB.Focus()
+            End If
+        Else
+            passed += 1
+        End If
+
+        'Your country
+
+        If countryRTB.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.DataCheckCountryError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TabControl1.SelectTab(1)
+            If countryRTB.CanFocus Then
+                countryRTB.Focus()
+            End If
+        Else
+            passed += 1
+        End If
+
+        'Your state
+        If stateRTB.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.DataCheckStateError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TabControl1.SelectTab(1)
+            If stateRTB.CanFocus Then
+                stateRTB.Focus()
+            End If
+        Else
+            passed += 1
+        End If
+
+        'your zip code
+
+        If zipRTB.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.DataCheckZipError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TabControl1.SelectTab(1)
+            zipRTB.Focus()
+        Else
+            passed += 1
+        End If
+
+        'Now the Executors
+
+        ' Primary Executor
+
+        'Primary Executor Name
+        If primaryExecutorRTB.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.DataCheckPrimaryExecutorNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TabControl1.SelectTab(2)
+            primaryExecutorRTB.Focus()
+        Else
+            passed += 1
+        End If
+
+        'Primary Executor street address
+        If primaryExecutorAddressRTB.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.DataCheckPrimaryExecutorAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TabControl1.SelectTab(2)
+            primaryExecutorAddressRTB.Focus()
+        Else
+            passed += 1
+        End If
+
+        'Primary Executor Occupation
+
+        If primaryExecutorOccupationRTB.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.DataCheckPrimaryExecutorOccupationError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TabControl1.SelectTab(2)
+            primaryExecutorOccupationRTB.Focus()
+        Else
+            passed += 1
+        End If
+
+        'Secondary Executor Name
+        If secondaryExecutorRTB.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.DataCheckSecondaryExecutorNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TabControl1.SelectTab(2)
+            secondaryExecutorRTB.Focus()
+        Else
+            passed += 1
+        End If
+
+        'Secondary Executor street address
+        If secondaryExecutorAddressRTB.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.DataCheckSecondaryExecutorAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TabControl1.SelectTab(2)
+            secondaryExecutorAddressRTB.Focus()
+        Else
+            passed += 1
+        End If
+
+        'Secondary Executor Occupation
+        If secondaryExecutorOccupationRTB.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.DataCheckSecondaryExecutorOccupationError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            TabControl1.SelectTab(2)
+            secondaryExecutorOccupationRTB.Focus()
+        Else
+            passed += 1
+        End If
+
+        'minor children and guardians
+        Dim guardianpassed As Integer = 0
+
+        'Begin checking wills information if minor children are part of the estate
+        If minorChildrenCB.Checked = True Then
+
+            'Primary Guardian Name
+            If primaryGuardianRTB.Text.ToString = "" Then
+                ' Guardian fields are checked only when minorChildrenCB is checked. Each filled
+                ' field adds one, so all six must be filled to reach 6.
+                MessageBox.Show(My.Resources.DataCheckPrimaryGuardianNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                TabControl1.SelectTab(4)
+                primaryGuardianRTB.Focus()
+            Else
+                guardianpassed += 1
+            End If
+
+            'Primary Guardian Address
+            If primaryGuardianAddressRTB.Text.ToString = "" Then
+                MessageBox.Show(My.Resources.DataCheckPrimaryGuardianAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                TabControl1.SelectTab(4)
+                primaryGuardianAddressRTB.Focus()
+            Else
+                guardianpassed += 1
+            End If
+
+            'Primary Guardian Occupation
+            If primaryGuardianOccupationRTB.Text.ToString = "" Then
+                MessageBox.Show(My.Resources.DataCheckPrimaryGuardianOccupationError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                TabControl1.SelectTab(4)
+                primaryGuardianOccupationRTB.Focus()
+            Else
+                guardianpassed += 1
+            End If
+
+            'Secondary Guardian Name
+            If secondaryGuardianRTB.Text.ToString = "" Then
+                MessageBox.Show(My.Resources.DataCheckSecondaryGuardianNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                TabControl1.SelectTab(4)
+                secondaryGuardianRTB.Focus()
+            Else
+                guardianpassed += 1
+            End If
+
+            'Secondary Guardian Address
+            If secondaryGuardianAddressRTB.Text.ToString = "" Then
+                MessageBox.Show(My.Resources.DataCheckSecondaryGuardianAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                TabControl1.SelectTab(4)
+                secondaryGuardianAddressRTB.Focus()
+            Else
+                guardianpassed += 1
+            End If
+
+            'Secondary Guardian Occupation
+            If secondaryGuardianOccupationRTB.Text.ToString = "" Then
+                MessageBox.Show(My.Resources.DataCheckSecondaryGuardianOccupationError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                TabControl1.SelectTab(4)
+                secondaryGuardianOccupationRTB.Focus()
+            Else
+                guardianpassed += 1
+            End If
+        Else
+            ' if there are no minor children, set guardianpassed = 6 so we don't get an error message
+            guardianpassed = 6
+        End If
+
+        'check to make sure the remains are disposed one way or the other
+        If cremationRB.Checked = False AndAlso intermentCB.Checked = False Then
+            ' Choosing either cremation or interment satisfies this check.
+            MessageBox.Show(My.Resources.DataCheckRemainsDisposalError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+
+            cremationRB.Focus()
+        End If
+
+        'If the guardian data passes, go on to prepare the will
+        If guardianpassed = 6 Then
+
+            ' Only the guardian count decides whether the will is prepared. Six means all six
+            ' guardian fields are filled, or minor children is unchecked. The other checks above
+            ' show their messages but do not stop this call.
+            Dim btn As Object = addBtn
+            prepareWillBtn_Click(btn, e)
+
+        End If
+
+        'Enable printing if the software is activated
+
+        If swActivated = True Then
+            ' Printing is enabled only when swActivated is set, whatever the checks above found.
+            btnPrint.Enabled = True
+            PrintToolStripMenuItem1.Enabled = True
+        End If
+    End Sub
+
+    Private Sub OKBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' The first-run flag is written before the buttons are enabled. Afterwards this button is
+        ' disabled and hidden so it cannot be clicked again on this form.
+        writeRegistry(My.Resources.RKFirstRun, 1)
+
+        'first-use section
+        'make sure  button is active
+        openBtn.Enabled = True
+        ' Printing stays off until the data check runs with swActivated set.
+        btnPrint.Enabled = False ' don't print anything just yet
+        saveBtn.Enabled = True
+        openBtn.Enabled = True
+        btnOK.Enabled = True
+
+        'Hide the first-run OK button
+        OKBtn.Enabled = False
+        OKBtn.Visible = False
+
+    End Sub
+
+
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        '-- This is for the quit button --
+
+        'Save the file if it ain't been noted as bein saved yet
+
+        If FileSaved = False Then
+
+            ' When FileSaved is False the save handler runs first. Close is called afterwards
+            ' whatever that handler does, unless it throws.
+            Dim ans As Object = addBtn
+
+            SaveToolStripMenuItem1_Click(ans, e)
+        End If
+
+        'Close the program
+        Me.Close()
+    End Sub
+
+    Private Sub saveBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveBtn.Click
+
+        ' The save button reuses the menu save handler, with addBtn as sender, so both go through
+        ' one save path.
+        Dim save As Object = addBtn
+
+        SaveToolStripMenuItem1_Click(save, e)
+
+    End Sub
+
+#End Region ' Laying on hands
+
+End Class

@@ -1,0 +1,425 @@
+#Region "Imports Statements"
+
+Imports System.IO
+Imports System.Drawing.Printing
+Imports System.Drawing.Font
+Imports RichTextBoxPrintCtrl
+Imports System.Security.Permissions
+Imports Microsoft.Win32
+#End Region
+
+Partial Public Class Main
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Declare without Ansi or Unicode marshals these strings as ANSI; Short is a 16-bit value on
+    ''' both sides.
+    ''' </summary>
+    Declare Function DNA_ProtectionOK Lib "DNA.DLL" (ByVal product_key As String, ByVal Request_EvalCode As Short, ByVal Use_MachineID As Short) As Short
+    Declare Function DNA_SetCDMPathName Lib "DNA.DLL" (ByVal path_name As String) As Short
+
+#Region "Tooltips"
+
+    ''' <summary>
+    ''' Whole-form clear buttons use TTClearForm; single-field clear buttons below use
+    ''' TTClearFields.
+    ''' </summary>
+    Private Sub clearAllSGBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearAllSGBtn.MouseHover
+        myTTText = My.Resources.TTClearForm
+        Me.AYFNTT.SetToolTip(Me.clearAllSGBtn, myTTText)
+    End Sub
+
+    Private Sub clearGGForm_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearGGForm.MouseHover
+        myTTText = My.Resources.TTClearForm
+        Me.AYFNTT.SetToolTip(Me.clearGGForm, myTTText)
+    End Sub
+
+    Private Sub clearResidueBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearResidueBtn.MouseHover
+        myTTText = My.Resources.TTClearForm
+        Me.AYFNTT.SetToolTip(Me.clearResidueBtn, myTTText)
+    End Sub
+
+    Private Sub clearSDFormBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearSDFormBtn.MouseHover
+        myTTText = My.Resources.TTClearForm
+        Me.AYFNTT.SetToolTip(Me.clearSDFormBtn, myTTText)
+    End Sub
+
+    Private Sub clearWitnessesFormBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearWitnessesFormBtn.MouseHover
+        myTTText = My.Resources.TTClearForm
+        Me.AYFNTT.SetToolTip(Me.clearWitnessesFormBtn, myTTText)
+    End Sub
+
+    Private Sub clearTestamentFormBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearTestamentFormBtn.MouseHover
+        myTTText = My.Resources.TTClearForm
+        Me.AYFNTT.SetToolTip(Me.clearTestamentFormBtn, myTTText)
+    End Sub
+
+    Private Sub clearSGBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearSGBtn.MouseHover
+        myTTText = My.Resources.TTClearFields
+        Me.AYFNTT.SetToolTip(Me.clearSGBtn, myTTText)
+    End Sub
+
+    Private Sub clearGGBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearGGBtn.MouseHover
+        myTTText = My.Resources.TTClearFields
+        Me.AYFNTT.SetToolTip(Me.clearGGBtn, myTTText)
+    End Sub
+
+    Private Sub clearEstateBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearEstateBtn.MouseHover
+        myTTText = My.Resources.TTClearFields
+        Me.AYFNTT.SetToolTip(Me.clearEstateBtn, myTTText)
+    End Sub
+
+    Private Sub checkAyDataBtn_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+        myTTText = My.Resources.TTCreateWill
+        Me.AYFNTT.SetToolTip(Me.checkAyDataBtn, myTTText)
+    End Sub
+
+    Private Sub openBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openBtn.MouseHover
+        myTTText = My.Resources.TTOpenWill
+        Me.AYFNTT.SetToolTip(Me.openBtn, myTTText)
+
+    End Sub
+
+    Private Sub btnHelp_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        myTTText = My.Resources.TTPageHelp
+        Me.AYFNTT.SetToolTip(Me.btnHelp, myTTText)
+    End Sub
+
+    Private Sub saveBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveBtn.MouseHover
+        myTTText = My.Resources.TTSaveWill
+        Me.AYFNTT.SetToolTip(Me.saveBtn, myTTText)
+
+    End Sub
+
+    Private Sub btnPrint_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.MouseHover
+        myTTText = My.Resources.TTPrintWill
+        Me.AYFNTT.SetToolTip(Me.btnPrint, myTTText)
+    End Sub
+
+#End Region
+
+
+#Region "BringToFront"
+
+    ''' <summary>
+    ''' Hovering the form or any tab raises the form to the front.
+    ''' </summary>
+    Private Sub Main_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.BringToFront()
+    End Sub
+
+    Private Sub TabControl1_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.MouseHover
+        Me.BringToFront()
+    End Sub
+
+    Private Sub AboutYouTab_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutYouTab.MouseHover
+        Me.BringToFront()
+    End Sub
+
+    Private Sub ExecTab_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExecTab.MouseHover
+        Me.BringToFront()
+    End Sub
+
+    Private Sub BodyTab_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BodyTab.MouseHover
+        Me.BringToFront()
+    End Sub
+
+    Private Sub MinorsTab_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinorsTab.MouseHover
+        Me.BringToFront()
+    End Sub
+
+    Private Sub SpecificGiftsTab_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpecificGiftsTab.MouseHover
+        Me.BringToFront()
+    End Sub
+
+    Private Sub GeneralGiftsTab_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GeneralGiftsTab.MouseHover
+        Me.BringToFront()
+    End Sub
+
+    Private Sub ResidueTab_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResidueTab.MouseHover
+        Me.BringToFront()
+    End Sub
+
+    Private Sub SimultaneousTab_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimultaneousTab.MouseHover
+        Me.BringToFront()
+    End Sub
+
+    Private Sub WitnessesTab_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WitnessesTab.MouseHover
+        Me.BringToFront()
+    End Sub
+
+    Private Sub TestamentTab_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestamentTab.MouseHover
+        Me.BringToFront()
+    End Sub
+
+    Private Sub FinishedTab_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FinishedTab.MouseHover
+        Me.BringToFront()
+    End Sub
+
+#End Region
+
+    Public Shared Function CheckMD5() As Boolean
+        ' Check DNA.DLL via MD5 key
+        Dim MD5 As String = DNA_INT.MD5File(Application.StartupPath & "\DNA.DLL")
+
+        ' An empty hash is taken to mean the DLL is missing; that case shows its own message, and
+        ' Main_Shown then shows a second one.
+        If MD5 = "" Then
+            System.Windows.Forms.MessageBox.Show("DNA.DLL file was not found.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        End If
+
+        ' The string compare is exact and case-sensitive, so the stored hash must match MD5File's
+        ' letter case.
+        If MD5 <> My.Resources.dnaHashCode.ToString Then
+            Return False
+        Else
+            Return True
+        End If
+
+    End Function
+
+    Public Function DNA_ProtectionOK_API() As Short
+
+        Dim rc As Short
+
+        Dim Request_EvalCode As Short
+        Dim Use_MachineID As Short
+
+
+        ' Both flags go to the DLL as Short; PK is the product key field.
+        Request_EvalCode = 1
+        Use_MachineID = 0
+
+        rc = DNA_ProtectionOK(PK, Request_EvalCode, Use_MachineID)
+        Return (rc)
+
+    End Function
+
+    Public Function DNA_ProtectionOk_source() As Short
+
+        Dim rc As Short
+        Dim Err_code As Short
+        Dim Act_code As Object
+        Dim Reg_code As String
+
+        Dim Passwd As Object
+        Dim email As String
+        Dim New_Passwd As Object
+
+        ' 99 is only a starting value; both branches below overwrite it before the return.
+        Err_code = 99 ' general error
+
+        rc = DNA_INT.DNA_Validate(PK)
+
+        ' Validate returns zero or less once the software is activated; any positive value falls
+        ' through to the activation dialogs, since the ElseIf only sees rc > 0.
+        If rc <= 0 Then 'software has been activated already OR OLD rc=error 
+
+            Err_code = rc
+
+        ElseIf rc >= 0 Then 'software must be activated OR reactivated
+
+            Dim myForm As New TFActivation_code
+
+            myForm.ShowDialog()
+
+            If myForm.DialogResult = DialogResult.OK Then
+                Act_code = myForm.activation_code.Text
+            Else
+                Err_code = 98 ' user cancelled the activation
+                myForm.Dispose()
+                Return (Err_code)
+            End If
+            myForm.Dispose()
+
+            rc = DNA_INT.DNA_Query(PK, CStr(Act_code))
+
+            ' A query result of 9 asks for reactivation with the old and new password; every other
+            ' result goes to first-time activation with password and email.
+            If rc = 9 Then ' DNA_REACTIVATE_SOFTWARE  
+
+                Dim myForm2 As New TFReactivate
+                myForm2.Act_code_display.Text = CStr(Act_code) 'shows Act_code to user
+
+                myForm2.ShowDialog()
+
+                If myForm2.DialogResult = DialogResult.OK Then
+                    Passwd = myForm2.password.Text
+                    New_Passwd = myForm2.new_password.Text
+                Else
+                    Err_code = 98 ' user cancelled the reactivation
+                    myForm2.Dispose()
+                    Return (Err_code)
+                End If
+                myForm2.Dispose()
+
+                rc = DNA_INT.DNA_Reactivate(PK, CStr(Act_code), CStr(Passwd), CStr(New_Passwd))
+
+            Else 'Act_code has to be used form activation
+
+                Dim myForm3 As New TFActivate
+                myForm3.Act_code_display.Text = CStr(Act_code) 'shows Act_code to user
+
+                myForm3.ShowDialog()
+
+                If myForm3.DialogResult = DialogResult.OK Then
+                    Passwd = myForm3.password.Text
+                    email = myForm3.email.Text
+                Else
+                    Err_code = 98 ' user cancelled the activation
+                    myForm3.Dispose()
+                    Return (Err_code)
+                End If
+                myForm3.Dispose()
+
+                rc = DNA_INT.DNA_Activate(PK, CStr(Act_code), CStr(Passwd), email)
+
+            End If
+
+            ' The activation or reactivation result becomes the return value, so 98 (cancelled)
+            ' and the library codes never mix with the initial 99.
+            Err_code = rc
+
+        End If
+
+        Return (Err_code)
+
+    End Function
+
+    Public Function readRegistry(ByRef myKeyName As String, ByRef keyValue As Integer) As Integer
+        Dim rkSoftware As RegistryKey
+        Dim keyDefault As Integer
+        Dim myKey As String
+        myKey = myKeyName
+
+        ' Opened read-only, which is enough for GetValue; writeRegistry opens it writable.
+        rkSoftware = Registry.CurrentUser.OpenSubKey(My.Resources.RKSoftware)
+
+        keyDefault = 0
+
+        If Not rkSoftware Is Nothing Then
+            ' A missing value gives 0; the stored value is converted with CInt, so a non-numeric
+            ' value throws here.
+            keyValue = CInt(rkSoftware.GetValue(myKeyName, keyDefault))
+
+            rkSoftware.Close()
+        ElseIf rkSoftware Is Nothing Then
+            ' When the subkey does not exist it is created and seeded with the keyValue passed in,
+            ' which is then returned unchanged.
+            rkSoftware = Registry.CurrentUser.CreateSubKey(My.Resources.RKSoftware)
+            'Actually you will never have to do this as it will
+            'be done during the installation of your program but ok...
+            rkSoftware.SetValue(myKeyName, keyValue)
+            rkSoftware.Close()
+        End If
+        Return keyValue
+    End Function
+
+
+    Public Function writeRegistry(ByRef myKeyName As String, ByRef keyValue As Integer) As Integer
+
+        Dim rkSoftware As RegistryKey
+
+        ' The second argument opens the key writable; a missing subkey is created instead.
+        rkSoftware = Registry.CurrentUser.OpenSubKey(My.Resources.RKSoftware, True)
+        If rkSoftware Is Nothing Then
+            rkSoftware = Registry.CurrentUser.CreateSubKey(My.Resources.RKSoftware)
+        End If
+        If Not (rkSoftware Is Nothing) Then
+
+            rkSoftware.SetValue(myKeyName, keyValue)
+            rkSoftware.Close()
+        End If
+    End Function
+
+    'Format the Text, Size and Indentation
+    Public Function formatMyString(ByRef X As String, ByRef PointSize As Integer, ByRef Style As String, ByRef indent As Integer) As String
+
+        ' With no selection, SelectedText inserts at the caret instead of replacing highlighted
+        ' text.
+        lastWillRTB.SelectionLength = 0
+        lastWillRTB.SelectionIndent = indent
+        ' Any style other than R, BU or B keeps the current selection font.
+        If Style = "R" Then
+            lastWillRTB.SelectionFont = New Drawing.Font("Arial", PointSize, Drawing.FontStyle.Regular)
+        End If
+
+        If Style = "BU" Then
+            lastWillRTB.SelectionFont = New Drawing.Font("Arial", PointSize, Drawing.FontStyle.Bold Or Drawing.FontStyle.Underline)
+        End If
+
+        If Style = "B" Then
+            lastWillRTB.SelectionFont = New Drawing.Font("Arial", PointSize, Drawing.FontStyle.Bold)
+        End If
+
+        lastWillRTB.SelectedText = X
+        ' Resetting the indent keeps text inserted after this from taking on the indent.
+        lastWillRTB.SelectionIndent = 0
+        Return X
+    End Function
+
+    'Get File Name.ext from combined path
+    Public Function getWillFileName(ByRef X As String, ByRef indent As Integer) As String
+        ' Works only on the fileName field; the X and indent arguments are not read.
+        strFullPathToFileName = fileName
+        ' For "C:\Docs\will.rtf" the last backslash is at 8, so Mid from 9 gives "will.rtf".
+        backslashPos = InStrRev(strFullPathToFileName, "\") ' find the location of the last backslash.
+        If backslashPos > 0 Then
+            strFileName = Mid(strFullPathToFileName, backslashPos + 1)
+        End If
+        Return strFileName
+    End Function
+
+    Public Function GetOSVersion() As String
+        ' Returns the Documents folder, the base for the CDM folder in Main_Shown.
+        Return System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal)
+    End Function
+
+    Private Sub Main_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Check for Invalid DNA.DLL
+        If CheckMD5() = False Then
+            MessageBox.Show("Invalid DNA.DLL file.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
+        DNA_INT.DNA_SetLanguage(0)
+        cdmPath = GetOSVersion()
+        fullPath = cdmPath & "\GarnoNor"
+        Try
+            If System.IO.Directory.Exists(fullPath.ToString) = False Then
+                System.IO.Directory.CreateDirectory(fullPath)
+            End If
+        Catch ex As Exception
+        End Try
+        Dim rc As Short
+        ' The CDM path goes under Documents\GarnoNor, the folder made just above; a failure
+        ' to create it is ignored and the run carries on with this path.
+        rc = DNA_SetCDMPathName(fullPath.ToString & ("\GarnoNor.CDM"))
+
+        cdmFilename = fullPath.ToString & "\GarnoNor.cdm"
+        Dim eval As String = ""
+        ' Passing 2 here differs from the 1 used in DNA_ProtectionOK_API; a result of zero or less
+        ' means the check passed and EVAL_CODE can be read.
+        rc = DNA_ProtectionOK(PK, 2, 0)
+        If rc <= 0 Then
+            eval = DNA_INT.DNA_Param("EVAL_CODE")
+            ' EVAL_CODE "1" keeps printing off; ReadOnly is not touched on this path, so the text
+            ' box keeps its designer setting.
+            If eval = "1" Then
+                swActivated = False
+                btnPrint.Enabled = False
+            Else
+                swActivated = True
+                lastWillRTB.ReadOnly = False
+                btnPrint.Enabled = True
+                btnActivate.Visible = False
+            End If
+        ElseIf rc = 98 Then
+            MessageBox.Show("Evaluation cancelled by User." & vbCrLf & "Program will now close", "GarnoNor Evaluation")
+            End
+        End If
+
+    End Sub
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents saveBtn As System.Windows.Forms.Button
+    Friend WithEvents ToolStripProgressBar1 As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents openBtn As System.Windows.Forms.Button
+    Friend WithEvents prepareWillBtn As System.Windows.Forms.Button
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents FileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SaveToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContentsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents clearSGBtn As System.Windows.Forms.Button
+    Friend WithEvents clearGGBtn As System.Windows.Forms.Button
+    Friend WithEvents clearAYBtn As System.Windows.Forms.Button
+    Friend WithEvents clearExecFormBtn As System.Windows.Forms.Button
+    Friend WithEvents clearBDFormBtn As System.Windows.Forms.Button
+    Friend WithEvents clearMCBtn As System.Windows.Forms.Button
+    Friend WithEvents clearAllSGBtn As System.Windows.Forms.Button
+    Friend WithEvents clearGGForm As System.Windows.Forms.Button
+    Friend WithEvents clearResidueBtn As System.Windows.Forms.Button
+    Friend WithEvents clearSDFormBtn As System.Windows.Forms.Button
+    Friend WithEvents clearWitnessesFormBtn As System.Windows.Forms.Button
+    Friend WithEvents clearTestamentFormBtn As System.Windows.Forms.Button
+    Friend WithEvents SupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents ageRTB As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents percentageResidue As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents simultaneousDeathRTB As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents beneficiariesLB As System.Windows.Forms.ListBox
+    Friend WithEvents clearEstateBtn As System.Windows.Forms.Button
+    Friend WithEvents addEstateBtn As System.Windows.Forms.Button
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+End Class
