@@ -474,6 +474,17 @@ Partial Public Class Main
 
     End Sub
 
+    ''' <summary>
+    ''' Asks for a file and saves the will there as rich text. A cancelled dialog saves nothing.
+    ''' </summary>
+    Private Sub SaveToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem1.Click
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+            fileName = SaveFileDialog1.FileName
+            lastWillRTB.SaveFile(fileName, RichTextBoxStreamType.RichText)
+            FileSaved = True
+        End If
+    End Sub
+
 #End Region ' Laying on hands
 
 End Class

@@ -11,13 +11,6 @@ Imports Microsoft.Win32
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Declare without Ansi or Unicode marshals these strings as ANSI; Short is a 16-bit value on
-    ''' both sides.
-    ''' </summary>
-    Declare Function DNA_ProtectionOK Lib "DNA.DLL" (ByVal product_key As String, ByVal Request_EvalCode As Short, ByVal Use_MachineID As Short) As Short
-    Declare Function DNA_SetCDMPathName Lib "DNA.DLL" (ByVal path_name As String) As Short
-
 #Region "Tooltips"
 
     ''' <summary>
@@ -334,7 +327,7 @@ Partial Public Class Main
     End Function
 
     'Format the Text, Size and Indentation
-    Public Function formatMyString(ByRef X As String, ByRef PointSize As Integer, ByRef Style As String, ByRef indent As Integer) As String
+    Public Function formatMyString(ByRef X As String, ByRef PointSize As Integer, Optional ByRef Style As String = "R", Optional ByRef indent As Integer = 0) As String
 
         ' With no selection, SelectedText inserts at the caret instead of replacing highlighted
         ' text.
@@ -376,7 +369,7 @@ Partial Public Class Main
         Return System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal)
     End Function
 
-    Private Sub Main_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Main_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Check for Invalid DNA.DLL
         If CheckMD5() = False Then
             MessageBox.Show("Invalid DNA.DLL file.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

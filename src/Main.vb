@@ -77,7 +77,7 @@ Partial Public Class Main
     Private cdmFilename As String
     Private oldCdm As String
 
-    Private PK As String 'program key 
+    Private PK As String = My.Resources.ProductKey 'program key 
     ''' <summary>
     ''' errno and err_no are Short, the same 16-bit width as both DNA.DLL return values, so
     ''' assigning a result to either needs no narrowing conversion.
