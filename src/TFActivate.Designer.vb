@@ -19,7 +19,7 @@ Partial Class TFActivate
 	'Required by the Windows Form Designer
 	Private components As System.ComponentModel.IContainer
 	Public WithEvents Cancel As System.Windows.Forms.Button
-	Public WithEvents Activate As System.Windows.Forms.Button
+	Public WithEvents Activate_Renamed As System.Windows.Forms.Button
 	Public WithEvents email As System.Windows.Forms.TextBox
 	Public WithEvents password As System.Windows.Forms.TextBox
 	Public WithEvents Act_code_display As System.Windows.Forms.Label
@@ -32,7 +32,7 @@ Partial Class TFActivate
 	'Do not modify it using the code editor.
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 		Me.Cancel = New System.Windows.Forms.Button
-		Me.Activate = New System.Windows.Forms.Button
+		Me.Activate_Renamed = New System.Windows.Forms.Button
 		Me.Frame1 = New System.Windows.Forms.GroupBox
 		Me.email = New System.Windows.Forms.TextBox
 		Me.password = New System.Windows.Forms.TextBox
@@ -52,14 +52,14 @@ Partial Class TFActivate
 		Me.Cancel.TabIndex = 3
 		Me.Cancel.Text = "&Cancel"
 		'
-		'Activate
+		'Activate_Renamed
 		'
-		Me.Activate.DialogResult = System.Windows.Forms.DialogResult.OK
-		Me.Activate.Location = New System.Drawing.Point(224, 144)
-		Me.Activate.Name = "Activate"
-		Me.Activate.Size = New System.Drawing.Size(81, 25)
-		Me.Activate.TabIndex = 2
-		Me.Activate.Text = "&Activate"
+		Me.Activate_Renamed.DialogResult = System.Windows.Forms.DialogResult.OK
+		Me.Activate_Renamed.Location = New System.Drawing.Point(224, 144)
+		Me.Activate_Renamed.Name = "Activate_Renamed"
+		Me.Activate_Renamed.Size = New System.Drawing.Size(81, 25)
+		Me.Activate_Renamed.TabIndex = 2
+		Me.Activate_Renamed.Text = "&Activate"
 		'
 		'Frame1
 		'
@@ -129,14 +129,14 @@ Partial Class TFActivate
 		'
 		'TFActivate
 		'
-		Me.AcceptButton = Me.Activate
+		Me.AcceptButton = Me.Activate_Renamed
 		Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
 		Me.CancelButton = Me.Cancel
 		Me.ClientSize = New System.Drawing.Size(407, 180)
 		Me.ControlBox = False
 		Me.Controls.Add(Me.Cancel)
-		Me.Controls.Add(Me.Activate)
+		Me.Controls.Add(Me.Activate_Renamed)
 		Me.Controls.Add(Me.Frame1)
 		Me.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle

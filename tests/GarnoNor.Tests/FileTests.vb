@@ -1,0 +1,24 @@
+Public Class FileTests
+
+    <Fact>
+    Public Sub SaveWritesTheWillToTheChosenFile()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".rtf")
+        UI.Run(Sub()
+                   Dim form As New GarnoNor.Main()
+                   form.Show()
+                   UI.Pump()
+                   form.lastWillRTB.Text = "My last will."
+                   form.SaveFileDialog1.FileName = path
+                   form.SaveToolStripMenuItem1.PerformClick()
+                   UI.Pump()
+                   Assert.True(UI.Field(form, "FileSaved"))
+                   Assert.Equal(path, UI.Field(form, "fileName"))
+                   IO.File.AppendAllText("/tmp/ui.log", "saved" & vbLf)
+                   Dim saved As New RichTextBox()
+                   saved.LoadFile(path, RichTextBoxStreamType.RichText)
+                   Assert.Equal("My last will.", saved.Text.TrimEnd())
+               End Sub)
+        IO.File.Delete(path)
+    End Sub
+
+End Class

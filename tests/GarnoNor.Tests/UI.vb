@@ -1,0 +1,75 @@
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Runs the program's forms on a UI thread of their own and answers the modal windows that they
+' open: each one is recorded (caption and message) and handed to the next answer in the queue,
+' or accepted when the queue is empty.
+Public Module UI
+
+    Public ReadOnly Shown As New List(Of String)
+    Public ReadOnly Answers As New Queue(Of Action(Of Form))
+
+    Public Sub Run(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Dim worker As New Thread(Sub()
+                                     Dim watcher As New System.Windows.Forms.Timer With {.Interval = 50}
+                                     AddHandler watcher.Tick, AddressOf Answer
+                                     watcher.Start()
+                                     Try
+                                         body()
+                                     Catch ex As Exception
+                                         failure = ex
+                                     End Try
+                                     watcher.Stop()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                         f.Dispose()
+                                     Next
+                                 End Sub)
+        worker.SetApartmentState(ApartmentState.STA)
+        Shown.Clear()
+        Answers.Clear()
+        seen.Clear()
+        handled.Clear()
+        worker.Start()
+        worker.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    Private ReadOnly handled As New HashSet(Of Form)
+    Private ReadOnly seen As New Dictionary(Of Form, Integer)
+
+    Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not (f.Modal AndAlso f.Visible) Then Continue For
+            seen(f) = If(seen.ContainsKey(f), seen(f), 0) + 1
+            ' A file dialog reads its folder on another thread: it is answered once that is done.
+            Dim wait As Integer = If(f.GetType().Name = "DialogForm", 20, 1)
+            If seen(f) > wait AndAlso handled.Add(f) Then
+                Dim message As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Shown.Add(f.Text & If(message Is Nothing, "", ": " & CStr(message.GetValue(f))))
+                If Answers.Count > 0 Then
+                    Answers.Dequeue()(f)
+                ElseIf f.AcceptButton IsNot Nothing Then
+                    f.AcceptButton.PerformClick()
+                Else
+                    f.DialogResult = DialogResult.OK
+                End If
+            End If
+        Next
+    End Sub
+
+    ' Lets the form handle what is waiting: events, timers, modal windows.
+    Public Sub Pump(Optional ByVal times As Integer = 20)
+        For i As Integer = 1 To times
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Next
+    End Sub
+
+    Public Function Field(ByVal owner As Object, ByVal name As String) As Object
+        Return owner.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
+    End Function
+
+End Module
