@@ -221,7 +221,7 @@ Partial Public Class Main
             formatMyString(" of: ", 10, , 60)
             formatMyString(splitString(1), 10, , 60)
             formatMyString(", I leave:", 10, , 60)
-            formatMyString(splitString(2) + "% of the residue of my estate." + vbCrLf + vbCrLf, 10, , 60)
+            formatMyString(splitString(2) + "of the residue of my estate." + vbCrLf + vbCrLf, 10, , 60)
             'display restrctions if any in the rtb with each name
             formatMyString("Conditons:" + vbCrLf + vbCrLf, 10, , 40)
             ' Only an exact match with the WillNoRestrictions resource counts as having no

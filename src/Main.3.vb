@@ -138,8 +138,8 @@ Partial Public Class Main
 
                 'if the total percentage is 100%, stop the beneficiary accumulation
                 If totalPercentage = 100 Then
-                    ' Reaching exactly 100 disables the entry fields. This method never enables
-                    ' them again, and clearEstateBtn_Click only clears them.
+                    ' Reaching exactly 100 disables the entry fields; clearResidueBtn_Click enables
+                    ' them again.
                     MessageBox.Show(My.Resources.EstateResidueAllocationMsg, "Estate Residue", _
                                     MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -197,7 +197,7 @@ Partial Public Class Main
     ''' click can show several message boxes, and the last failing field keeps the selected tab and
     ''' focus.
     ''' </summary>
-    Private Sub checkAyDataBtn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub checkAyDataBtn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkAyDataBtn.Click
 
         'Final passed variable to move on to the next step
         Dim passed As Integer = 0
@@ -425,7 +425,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub OKBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OKBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKBtn.Click
         ' The first-run flag is written before the buttons are enabled. Afterwards this button is
         ' disabled and hidden so it cannot be clicked again on this form.
         writeRegistry(My.Resources.RKFirstRun, 1)
@@ -446,7 +446,7 @@ Partial Public Class Main
     End Sub
 
 
-    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click, ExitToolStripMenuItem1.Click, ExitToolStripMenuItem.Click
         '-- This is for the quit button --
 
         'Save the file if it ain't been noted as bein saved yet
@@ -482,6 +482,212 @@ Partial Public Class Main
             fileName = SaveFileDialog1.FileName
             lastWillRTB.SaveFile(fileName, RichTextBoxStreamType.RichText)
             FileSaved = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The first-run flag that OKBtn_Click writes: once it is set, the form starts as that
+    ''' click leaves it.
+    ''' </summary>
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If readRegistry(My.Resources.RKFirstRun, firstTime) = 1 Then
+            OKBtn_Click(OKBtn, e)
+        End If
+    End Sub
+
+    Private Sub addBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addBtn.Click
+        addGift(specificGiftBeneficiaryRTB, specificGiftAddressRTB, specificGiftRTB, specificGiftsLB)
+    End Sub
+
+    Private Sub addGeneralBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addGeneralBtn.Click
+        addGift(generalGiftBeneficiaryRTB, generalGiftAddressRTB, generalGift, generalGiftLB)
+    End Sub
+
+    ''' <summary>
+    ''' Lists a gift in the three-part "beneficiary | address | gift" form that prepareWillBtn_Click
+    ''' splits, then empties the fields. An empty field gets a warning and nothing is listed.
+    ''' </summary>
+    Private Sub addGift(ByVal beneficiary As RichTextBox, ByVal address As RichTextBox, ByVal gift As RichTextBox, ByVal list As ListBox)
+        If beneficiary.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.BeneficiaryNameError, My.Resources.BeneficiaryErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            beneficiary.Focus()
+        ElseIf address.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.BeneficiaryAddressError, My.Resources.BeneficiaryErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            address.Focus()
+        ElseIf gift.Text.ToString = "" Then
+            MessageBox.Show(My.Resources.GiftError, My.Resources.BeneficiaryErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            gift.Focus()
+        Else
+            list.Items.Add(beneficiary.Text & " | " & address.Text & " | " & gift.Text)
+            beneficiary.Clear()
+            address.Clear()
+            gift.Clear()
+            beneficiary.Focus()
+        End If
+    End Sub
+
+    Private Sub clearSGBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearSGBtn.Click
+        specificGiftBeneficiaryRTB.Clear()
+        specificGiftAddressRTB.Clear()
+        specificGiftRTB.Clear()
+    End Sub
+
+    Private Sub clearGGBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearGGBtn.Click
+        generalGiftBeneficiaryRTB.Clear()
+        generalGiftAddressRTB.Clear()
+        generalGift.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' The "Clear All Fields" buttons empty the page they stand on.
+    ''' </summary>
+    Private Sub clearAllFields_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearAYBtn.Click, clearExecFormBtn.Click, clearMCBtn.Click, clearAllSGBtn.Click, clearGGForm.Click, clearSDFormBtn.Click, clearWitnessesFormBtn.Click, clearTestamentFormBtn.Click
+        clearPage(CType(sender, Control).Parent)
+    End Sub
+
+    Private Sub clearBDFormBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearBDFormBtn.Click
+        clearPage(BodyTab)
+        transplantation = False
+    End Sub
+
+    Private Sub clearResidueBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearResidueBtn.Click
+        clearPage(ResidueTab)
+        totalPercentage = 0
+        totalAllocatedTB.Text = totalPercentage
+        primaryBeneficiaryNameRTB.Enabled = True
+        primaryBeneficiaryAddressRTB.Enabled = True
+        residuePurposeRTB.Enabled = True
+        percentageResidue.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Empties the entry fields, check boxes, radio buttons and lists of a page and its groups.
+    ''' </summary>
+    Private Sub clearPage(ByVal page As Control)
+        For Each field As Control In page.Controls
+            If TypeOf field Is TextBoxBase Then
+                CType(field, TextBoxBase).Clear()
+            ElseIf TypeOf field Is CheckBox Then
+                CType(field, CheckBox).Checked = False
+            ElseIf TypeOf field Is RadioButton Then
+                CType(field, RadioButton).Checked = False
+            ElseIf TypeOf field Is ListBox Then
+                CType(field, ListBox).Items.Clear()
+            Else
+                clearPage(field)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' transplantation stays True while any organ box is checked. A named organ, "Any required"
+    ''' and the body to research exclude each other, so the will never contradicts itself.
+    ''' </summary>
+    Private Sub organCB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles heartCB.Click, liverCB.Click, lungsCB.Click, bonesCB.Click, eyesCB.Click, kidneyCB.Click
+        If CType(sender, CheckBox).Checked Then
+            anyCB.Checked = False
+            anatomicalCB.Checked = False
+        End If
+        transplantation = heartCB.Checked Or liverCB.Checked Or lungsCB.Checked Or bonesCB.Checked Or eyesCB.Checked Or kidneyCB.Checked
+    End Sub
+
+    Private Sub anyCB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles anyCB.Click, anatomicalCB.Click
+        If CType(sender, CheckBox).Checked Then
+            For Each organ As CheckBox In New CheckBox() {heartCB, liverCB, lungsCB, bonesCB, eyesCB, kidneyCB}
+                organ.Checked = False
+            Next
+            transplantation = False
+            If sender Is anatomicalCB Then anyCB.Checked = False Else anatomicalCB.Checked = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The guardians and the age of inheritance are asked for only while there are minor children.
+    ''' </summary>
+    Private Sub minorChildrenCB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minorChildrenCB.CheckedChanged
+        noMinorChildren = Not minorChildrenCB.Checked
+        For Each field As Control In New Control() {primaryGuardianRTB, primaryGuardianAddressRTB, primaryGuardianOccupationRTB, secondaryGuardianRTB, secondaryGuardianAddressRTB, secondaryGuardianOccupationRTB, ageRTB}
+            field.Enabled = minorChildrenCB.Checked
+        Next
+    End Sub
+
+    Private Sub openBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openBtn.Click, OpenToolStripMenuItem1.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            fileName = OpenFileDialog1.FileName
+            lastWillRTB.LoadFile(fileName, RichTextBoxStreamType.RichText)
+            readFromFile = True
+            TabControl1.SelectedTab = FinishedTab
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Clears every page through its own clear handler, and the will.
+    ''' </summary>
+    Private Sub NewToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem1.Click
+        For Each btn As Button In New Button() {clearAYBtn, clearExecFormBtn, clearMCBtn, clearAllSGBtn, clearGGForm, clearSDFormBtn, clearWitnessesFormBtn, clearTestamentFormBtn}
+            clearAllFields_Click(btn, e)
+        Next
+        clearBDFormBtn_Click(clearBDFormBtn, e)
+        clearResidueBtn_Click(clearResidueBtn, e)
+        lastWillRTB.Clear()
+    End Sub
+
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click, PrintToolStripMenuItem1.Click
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then
+            PrintDocument1.Print()
+        End If
+    End Sub
+
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        checkPrint = 0
+    End Sub
+
+    ''' <summary>
+    ''' Each page prints the will from checkPrint on, and checkPrint moves to where the next page
+    ''' starts, while text is left.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        checkPrint = lastWillRTB.Print(checkPrint, lastWillRTB.TextLength, e)
+        e.HasMorePages = checkPrint < lastWillRTB.TextLength
+    End Sub
+
+    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem1.Click
+        Using about As New AboutBox1
+            about.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub ContentsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem1.Click
+        showHelp()
+    End Sub
+
+    ''' <summary>
+    ''' The Help dialog has no control box, so its OK button is shown for the user to close it.
+    ''' </summary>
+    Private Sub showHelp()
+        Using helpDlg As New Help
+            helpDlg.OK_Button.Visible = True
+            helpDlg.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub SupportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SupportToolStripMenuItem.Click
+        MessageBox.Show(My.Resources.SupportMsg, "Support", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    ''' <summary>
+    ''' Activation through the program's own dialogs. Zero or less leaves the form as the
+    ''' activated branch of Main_Shown does; a refusal is shown, and a cancel (98) changes nothing.
+    ''' </summary>
+    Private Sub btnActivate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActivate.Click
+        Dim rc As Short = DNA_ProtectionOk_source()
+        If rc <= 0 Then
+            swActivated = True
+            lastWillRTB.ReadOnly = False
+            btnPrint.Enabled = True
+            btnActivate.Visible = False
+        ElseIf rc <> 98 Then
+            MessageBox.Show(DNA_INT.DNA_Error(rc), "Product Activation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
     End Sub
 

@@ -238,6 +238,12 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property GiftError() As String
+            Get
+                Return ResourceManager.GetString("GiftError", resourceCulture)
+            End Get
+        End Property
+
         Friend ReadOnly Property guardiansLine() As String
             Get
                 Return ResourceManager.GetString("guardiansLine", resourceCulture)
@@ -307,6 +313,12 @@ Namespace My.Resources
         Friend ReadOnly Property specificGiftsLine() As String
             Get
                 Return ResourceManager.GetString("specificGiftsLine", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property SupportMsg() As String
+            Get
+                Return ResourceManager.GetString("SupportMsg", resourceCulture)
             End Get
         End Property
 

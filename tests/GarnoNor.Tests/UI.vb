@@ -28,6 +28,7 @@ Public Module UI
                                      Next
                                  End Sub)
         worker.SetApartmentState(ApartmentState.STA)
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(GarnoNor.My.Resources.RKSoftware, False)
         Shown.Clear()
         Answers.Clear()
         seen.Clear()
@@ -66,6 +67,37 @@ Public Module UI
             Application.DoEvents()
             Thread.Sleep(10)
         Next
+    End Sub
+
+    ' Starts the program's main form as a user meets it.
+    Public Function StartMain() As GarnoNor.Main
+        Dim form As New GarnoNor.Main()
+        form.Show()
+        Pump()
+        Shown.Clear()
+        Return form
+    End Function
+
+    ' A click as the user makes it, for controls that have no PerformClick.
+    Public Sub Click(ByVal target As Control)
+        target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ' Fills in every field that Create Will checks.
+    Public Sub FillRequired(ByVal form As GarnoNor.Main)
+        form.FullNameRTB.Text = "Jane Doe"
+        form.AddressRTB1.Text = "1 High Street"
+        form.Address2RTB.Text = "Springfield"
+        form.stateRTB.Text = "Oregon"
+        form.countryRTB.Text = "USA"
+        form.zipRTB.Text = "97000"
+        form.primaryExecutorRTB.Text = "John Roe"
+        form.primaryExecutorAddressRTB.Text = "2 Low Road"
+        form.primaryExecutorOccupationRTB.Text = "Lawyer"
+        form.secondaryExecutorRTB.Text = "Mary Poe"
+        form.secondaryExecutorAddressRTB.Text = "3 Mill Lane"
+        form.secondaryExecutorOccupationRTB.Text = "Teacher"
+        form.cremationRB.Checked = True
     End Sub
 
     Public Function Field(ByVal owner As Object, ByVal name As String) As Object
