@@ -50,15 +50,21 @@ Public Module UI
             If seen(f) > wait AndAlso handled.Add(f) Then
                 Dim message As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Shown.Add(f.Text & If(message Is Nothing, "", ": " & CStr(message.GetValue(f))))
-                If Answers.Count > 0 Then
-                    Answers.Dequeue()(f)
-                ElseIf f.AcceptButton IsNot Nothing Then
-                    f.AcceptButton.PerformClick()
-                Else
-                    f.DialogResult = DialogResult.OK
-                End If
+                Dim reply As Action(Of Form) = AddressOf Accept
+                If Answers.Count > 0 Then reply = Answers.Dequeue()
+                ' Answered after this tick, so that a window the answer opens gets its own ticks.
+                Dim window As Form = f
+                f.BeginInvoke(New MethodInvoker(Sub() reply(window)))
             End If
         Next
+    End Sub
+
+    Private Sub Accept(ByVal f As Form)
+        If f.AcceptButton IsNot Nothing Then
+            f.AcceptButton.PerformClick()
+        Else
+            f.DialogResult = DialogResult.OK
+        End If
     End Sub
 
     ' Lets the form handle what is waiting: events, timers, modal windows.
