@@ -62,7 +62,7 @@ Partial Public Class Main
         Me.AYFNTT.SetToolTip(Me.clearEstateBtn, myTTText)
     End Sub
 
-    Private Sub checkAyDataBtn_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub checkAyDataBtn_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles checkAyDataBtn.MouseHover
         myTTText = My.Resources.TTCreateWill
         Me.AYFNTT.SetToolTip(Me.checkAyDataBtn, myTTText)
     End Sub
@@ -73,7 +73,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub btnHelp_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnHelp_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.MouseHover
         myTTText = My.Resources.TTPageHelp
         Me.AYFNTT.SetToolTip(Me.btnHelp, myTTText)
     End Sub
@@ -89,6 +89,139 @@ Partial Public Class Main
         Me.AYFNTT.SetToolTip(Me.btnPrint, myTTText)
     End Sub
 
+    ''' <summary>
+    ''' The fields below set their tooltip on the control that the mouse is over.
+    ''' </summary>
+    Private Sub addGift_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addBtn.MouseHover, addGeneralBtn.MouseHover
+        myTTText = My.Resources.TTAddGift
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub addEstateBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addEstateBtn.MouseHover
+        myTTText = My.Resources.TTAddEstate
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub ageRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ageRTB.MouseHover
+        myTTText = My.Resources.TTAge
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub anatomicalCB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles anatomicalCB.MouseHover
+        myTTText = My.Resources.TTAnatomical
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub anyCB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles anyCB.MouseHover
+        myTTText = My.Resources.TTAnyOrgans
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub organCB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles heartCB.MouseHover, liverCB.MouseHover, lungsCB.MouseHover, bonesCB.MouseHover, eyesCB.MouseHover, kidneyCB.MouseHover
+        myTTText = My.Resources.TTOrgan
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub lists_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles beneficiariesLB.MouseHover, generalGiftLB.MouseHover, specificGiftsLB.MouseHover
+        myTTText = My.Resources.TTList
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub clearPage_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearAYBtn.MouseHover, clearBDFormBtn.MouseHover, clearExecFormBtn.MouseHover, clearMCBtn.MouseHover
+        myTTText = My.Resources.TTClearForm
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub FullNameRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullNameRTB.MouseHover
+        myTTText = My.Resources.TTFullName
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub AddressRTB1_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddressRTB1.MouseHover
+        myTTText = My.Resources.TTAddress
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub Address2RTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Address2RTB.MouseHover
+        myTTText = My.Resources.TTCity
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub stateRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stateRTB.MouseHover
+        myTTText = My.Resources.TTState
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub countryRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles countryRTB.MouseHover
+        myTTText = My.Resources.TTCountry
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub zipRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zipRTB.MouseHover
+        myTTText = My.Resources.TTZip
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub cremationRB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cremationRB.MouseHover
+        myTTText = My.Resources.TTCremation
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub intermentCB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles intermentCB.MouseHover
+        myTTText = My.Resources.TTInterment
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub otherWishesRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles otherWishesRTB.MouseHover
+        myTTText = My.Resources.TTOtherWishes
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub gift_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles specificGiftRTB.MouseHover, generalGift.MouseHover
+        myTTText = My.Resources.TTGift
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub beneficiaryName_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles specificGiftBeneficiaryRTB.MouseHover, generalGiftBeneficiaryRTB.MouseHover, primaryBeneficiaryNameRTB.MouseHover
+        myTTText = My.Resources.TTBeneficiaryName
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub beneficiaryAddress_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles specificGiftAddressRTB.MouseHover, generalGiftAddressRTB.MouseHover, primaryBeneficiaryAddressRTB.MouseHover
+        myTTText = My.Resources.TTBeneficiaryAddress
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub percentageResidue_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles percentageResidue.MouseHover
+        myTTText = My.Resources.TTPercentage
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub simultaneousDeathRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles simultaneousDeathRTB.MouseHover
+        myTTText = My.Resources.TTSimultaneousDeath
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub testamentRTBold_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testamentRTBold.MouseHover
+        myTTText = My.Resources.TTTestament
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub personName_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles primaryExecutorRTB.MouseHover, secondaryExecutorRTB.MouseHover, primaryGuardianRTB.MouseHover, secondaryGuardianRTB.MouseHover, witness1NameRTB.MouseHover, witness2NameRTB.MouseHover
+        myTTText = My.Resources.TTPersonName
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub personAddress_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles primaryExecutorAddressRTB.MouseHover, secondaryExecutorAddressRTB.MouseHover, primaryGuardianAddressRTB.MouseHover, secondaryGuardianAddressRTB.MouseHover, witness1AddressRTB.MouseHover, witness2AddressRTB.MouseHover
+        myTTText = My.Resources.TTPersonAddress
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
+    Private Sub personOccupation_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles primaryExecutorOccupationRTB.MouseHover, secondaryExecutorOccupationRTB.MouseHover, primaryGuardianOccupationRTB.MouseHover, secondaryGuardianOccupationRTB.MouseHover, witness1OccupationRTB.MouseHover, witness2OccupationRTB.MouseHover
+        myTTText = My.Resources.TTPersonOccupation
+        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+    End Sub
+
 #End Region
 
 
@@ -97,7 +230,7 @@ Partial Public Class Main
     ''' <summary>
     ''' Hovering the form or any tab raises the form to the front.
     ''' </summary>
-    Private Sub Main_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Main_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.MouseHover
         Me.BringToFront()
     End Sub
 
@@ -147,6 +280,117 @@ Partial Public Class Main
 
     Private Sub FinishedTab_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FinishedTab.MouseHover
         Me.BringToFront()
+    End Sub
+
+#End Region
+
+#Region "Enter and Leave"
+
+    ''' <summary>
+    ''' Over a list or a long text, the control takes the focus so that the wheel scrolls it.
+    ''' </summary>
+    Private Sub scrollable_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles beneficiariesLB.MouseEnter, generalGiftLB.MouseEnter, introductionRTB.MouseEnter, otherWishesRTB.MouseEnter, specificGiftsLB.MouseEnter, testamentRTBold.MouseEnter
+        CType(sender, Control).Focus()
+    End Sub
+
+    Private Sub IntrTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IntrTab.Enter
+        introductionRTB.Text = My.Resources.Introduction
+    End Sub
+
+    ''' <summary>
+    ''' The first-entry fields give a page's guidance the first time the user comes to it.
+    ''' </summary>
+    Private Sub AboutYouTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutYouTab.Enter
+        If aboutYouFirstEntry = False Then
+            aboutYouFirstEntry = True
+            showHelp()
+        End If
+        firstField(FullNameRTB)
+    End Sub
+
+    Private Sub ExecTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExecTab.Enter
+        If executorFirstEntry = False Then
+            executorFirstEntry = True
+            MessageBox.Show(My.Resources.ExecutorGuidance, "Executors", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+        firstField(primaryExecutorRTB)
+    End Sub
+
+    Private Sub MinorsTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinorsTab.Enter
+        If guardianFirstEntry = False Then
+            guardianFirstEntry = True
+            MessageBox.Show(My.Resources.GuardianGuidance, "Minor Children", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+        firstField(minorChildrenCB)
+    End Sub
+
+    Private Sub ResidueTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResidueTab.Enter
+        totalAllocatedTB.Text = totalPercentage
+        firstField(primaryBeneficiaryNameRTB)
+    End Sub
+
+    Private Sub BodyTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BodyTab.Enter
+        firstField(anatomicalCB)
+    End Sub
+
+    Private Sub SpecificGiftsTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpecificGiftsTab.Enter
+        firstField(specificGiftBeneficiaryRTB)
+    End Sub
+
+    Private Sub GeneralGiftsTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GeneralGiftsTab.Enter
+        firstField(generalGiftBeneficiaryRTB)
+    End Sub
+
+    Private Sub SimultaneousTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimultaneousTab.Enter
+        firstField(simultaneousDeathRTB)
+    End Sub
+
+    Private Sub WitnessesTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WitnessesTab.Enter
+        firstField(witness1NameRTB)
+    End Sub
+
+    Private Sub TestamentTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestamentTab.Enter
+        firstField(testamentRTBold)
+    End Sub
+
+    Private Sub FinishedTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FinishedTab.Enter
+        firstField(checkAyDataBtn)
+    End Sub
+
+    ''' <summary>
+    ''' A user who comes to a page by its tab starts at the page's first field; one who clicked a
+    ''' field keeps it.
+    ''' </summary>
+    Private Sub firstField(ByVal field As Control)
+        If ActiveControl Is TabControl1 AndAlso field.CanFocus Then
+            field.Focus()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The field being filled in stands out while it has the focus.
+    ''' </summary>
+    Private Sub field_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullNameRTB.Enter, AddressRTB1.Enter, Address2RTB.Enter, zipRTB.Enter, primaryExecutorRTB.Enter, primaryExecutorAddressRTB.Enter, primaryExecutorOccupationRTB.Enter, secondaryExecutorRTB.Enter, secondaryExecutorAddressRTB.Enter, secondaryExecutorOccupationRTB.Enter
+        CType(sender, Control).BackColor = Color.LightYellow
+    End Sub
+
+    Private Sub field_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullNameRTB.Leave, AddressRTB1.Leave, Address2RTB.Leave, zipRTB.Leave, primaryExecutorRTB.Leave, primaryExecutorAddressRTB.Leave, primaryExecutorOccupationRTB.Leave, secondaryExecutorRTB.Leave, secondaryExecutorAddressRTB.Leave, secondaryExecutorOccupationRTB.Leave
+        CType(sender, Control).BackColor = SystemColors.Window
+    End Sub
+
+    ''' <summary>
+    ''' A guardian field selects its text on entry, so that typing replaces an earlier entry.
+    ''' </summary>
+    Private Sub guardian_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles primaryGuardianRTB.Enter, primaryGuardianAddressRTB.Enter, primaryGuardianOccupationRTB.Enter, secondaryGuardianRTB.Enter, secondaryGuardianAddressRTB.Enter, secondaryGuardianOccupationRTB.Enter
+        CType(sender, TextBoxBase).SelectAll()
+    End Sub
+
+    Private Sub countryRTB_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles countryRTB.Leave
+        countryOfResidence = countryRTB.Text.ToString
+    End Sub
+
+    Private Sub stateRTB_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stateRTB.Leave
+        stateOfResidence = stateRTB.Text.ToString
     End Sub
 
 #End Region

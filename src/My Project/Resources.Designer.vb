@@ -226,6 +226,12 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property ExecutorGuidance() As String
+            Get
+                Return ResourceManager.GetString("ExecutorGuidance", resourceCulture)
+            End Get
+        End Property
+
         Friend ReadOnly Property executorLine() As String
             Get
                 Return ResourceManager.GetString("executorLine", resourceCulture)
@@ -244,6 +250,12 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property GuardianGuidance() As String
+            Get
+                Return ResourceManager.GetString("GuardianGuidance", resourceCulture)
+            End Get
+        End Property
+
         Friend ReadOnly Property guardiansLine() As String
             Get
                 Return ResourceManager.GetString("guardiansLine", resourceCulture)
@@ -253,6 +265,12 @@ Namespace My.Resources
         Friend ReadOnly Property HdrEstateResidue() As String
             Get
                 Return ResourceManager.GetString("HdrEstateResidue", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Introduction() As String
+            Get
+                Return ResourceManager.GetString("Introduction", resourceCulture)
             End Get
         End Property
 
@@ -322,6 +340,60 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property TTAddEstate() As String
+            Get
+                Return ResourceManager.GetString("TTAddEstate", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTAddGift() As String
+            Get
+                Return ResourceManager.GetString("TTAddGift", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTAddress() As String
+            Get
+                Return ResourceManager.GetString("TTAddress", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTAge() As String
+            Get
+                Return ResourceManager.GetString("TTAge", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTAnatomical() As String
+            Get
+                Return ResourceManager.GetString("TTAnatomical", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTAnyOrgans() As String
+            Get
+                Return ResourceManager.GetString("TTAnyOrgans", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTBeneficiaryAddress() As String
+            Get
+                Return ResourceManager.GetString("TTBeneficiaryAddress", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTBeneficiaryName() As String
+            Get
+                Return ResourceManager.GetString("TTBeneficiaryName", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTCity() As String
+            Get
+                Return ResourceManager.GetString("TTCity", resourceCulture)
+            End Get
+        End Property
+
         Friend ReadOnly Property TTClearFields() As String
             Get
                 Return ResourceManager.GetString("TTClearFields", resourceCulture)
@@ -334,9 +406,45 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property TTCountry() As String
+            Get
+                Return ResourceManager.GetString("TTCountry", resourceCulture)
+            End Get
+        End Property
+
         Friend ReadOnly Property TTCreateWill() As String
             Get
                 Return ResourceManager.GetString("TTCreateWill", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTCremation() As String
+            Get
+                Return ResourceManager.GetString("TTCremation", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTFullName() As String
+            Get
+                Return ResourceManager.GetString("TTFullName", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTGift() As String
+            Get
+                Return ResourceManager.GetString("TTGift", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTInterment() As String
+            Get
+                Return ResourceManager.GetString("TTInterment", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTList() As String
+            Get
+                Return ResourceManager.GetString("TTList", resourceCulture)
             End Get
         End Property
 
@@ -346,9 +454,45 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property TTOrgan() As String
+            Get
+                Return ResourceManager.GetString("TTOrgan", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTOtherWishes() As String
+            Get
+                Return ResourceManager.GetString("TTOtherWishes", resourceCulture)
+            End Get
+        End Property
+
         Friend ReadOnly Property TTPageHelp() As String
             Get
                 Return ResourceManager.GetString("TTPageHelp", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTPercentage() As String
+            Get
+                Return ResourceManager.GetString("TTPercentage", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTPersonAddress() As String
+            Get
+                Return ResourceManager.GetString("TTPersonAddress", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTPersonName() As String
+            Get
+                Return ResourceManager.GetString("TTPersonName", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTPersonOccupation() As String
+            Get
+                Return ResourceManager.GetString("TTPersonOccupation", resourceCulture)
             End Get
         End Property
 
@@ -361,6 +505,30 @@ Namespace My.Resources
         Friend ReadOnly Property TTSaveWill() As String
             Get
                 Return ResourceManager.GetString("TTSaveWill", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTSimultaneousDeath() As String
+            Get
+                Return ResourceManager.GetString("TTSimultaneousDeath", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTState() As String
+            Get
+                Return ResourceManager.GetString("TTState", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTTestament() As String
+            Get
+                Return ResourceManager.GetString("TTTestament", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property TTZip() As String
+            Get
+                Return ResourceManager.GetString("TTZip", resourceCulture)
             End Get
         End Property
 

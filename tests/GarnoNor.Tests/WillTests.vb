@@ -29,7 +29,7 @@ Public Class WillTests
                    UI.Click(form.checkAyDataBtn)
                    UI.Pump()
                    Assert.Equal({"Missing Information: Please enter your zip or postal code on the About You page.",
-                                 "Missing Information: Please choose cremation or interment on the Body Disposal page."}, UI.Shown.Take(2))
+                                 "Missing Information: Please choose cremation or interment on the Body Disposal page."}, UI.Shown.Where(Function(m) m.StartsWith("Missing")))
                End Sub)
     End Sub
 
