@@ -49,7 +49,7 @@ Partial Class TFActivate
 		Me.Cancel.Location = New System.Drawing.Point(312, 144)
 		Me.Cancel.Name = "Cancel"
 		Me.Cancel.Size = New System.Drawing.Size(73, 25)
-		Me.Cancel.TabIndex = 3
+		Me.Cancel.TabIndex = 2
 		Me.Cancel.Text = "&Cancel"
 		'
 		'Activate_Renamed
@@ -58,7 +58,7 @@ Partial Class TFActivate
 		Me.Activate_Renamed.Location = New System.Drawing.Point(224, 144)
 		Me.Activate_Renamed.Name = "Activate_Renamed"
 		Me.Activate_Renamed.Size = New System.Drawing.Size(81, 25)
-		Me.Activate_Renamed.TabIndex = 2
+		Me.Activate_Renamed.TabIndex = 1
 		Me.Activate_Renamed.Text = "&Activate"
 		'
 		'Frame1
@@ -73,7 +73,7 @@ Partial Class TFActivate
 		Me.Frame1.Location = New System.Drawing.Point(16, 16)
 		Me.Frame1.Name = "Frame1"
 		Me.Frame1.Size = New System.Drawing.Size(369, 113)
-		Me.Frame1.TabIndex = 4
+		Me.Frame1.TabIndex = 0
 		Me.Frame1.TabStop = False
 		Me.Frame1.Text = "Activation Information"
 		'
@@ -92,7 +92,7 @@ Partial Class TFActivate
 		Me.Act_code_display.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Act_code_display.Location = New System.Drawing.Point(136, 27)
 		Me.Act_code_display.Name = "Act_code_display"
-		Me.Act_code_display.Size = New System.Drawing.Size(209, 17)
+		Me.Act_code_display.Size = New System.Drawing.Size(209, 21)
 		'
 		'Label2
 		'

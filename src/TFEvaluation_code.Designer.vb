@@ -61,7 +61,7 @@ Partial Class TFEvaluation_code
 		Me.Frame1.Location = New System.Drawing.Point(16, 16)
 		Me.Frame1.Name = "Frame1"
 		Me.Frame1.Size = New System.Drawing.Size(367, 81)
-		Me.Frame1.TabIndex = 3
+		Me.Frame1.TabIndex = 0
 		Me.Frame1.TabStop = False
 		Me.Frame1.Text = "Please enter the e-mail address for your Evaluation Code"
 		'
