@@ -62,9 +62,6 @@ Partial Public Class Main
                         'Nope, go ahead and add this to the total percentage
                         totalPercentage += percentage
 
-                        'Make sure this worked by resetting the percentageError to false
-                        percentageError = False
-
                     End If ' totalPercentage + percentage > 100
                 End If 'totalPercentage = 0
             End If ' percentage > 100

@@ -2,12 +2,14 @@ Public Class FileTests
 
     <Fact>
     Public Sub SaveWritesTheWillToTheChosenFile()
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".rtf")
+        Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
+        Dim path As String = IO.Path.Combine(folder, "will.rtf")
         UI.Run(Sub()
                    Dim form As New GarnoNor.Main()
                    form.Show()
                    UI.Pump()
                    form.lastWillRTB.Text = "My last will."
+                   form.SaveFileDialog1.InitialDirectory = folder
                    form.SaveFileDialog1.FileName = path
                    form.SaveToolStripMenuItem1.PerformClick()
                    UI.Pump()
@@ -18,7 +20,7 @@ Public Class FileTests
                    saved.LoadFile(path, RichTextBoxStreamType.RichText)
                    Assert.Equal("My last will.", saved.Text.TrimEnd())
                End Sub)
-        IO.File.Delete(path)
+        IO.Directory.Delete(folder, True)
     End Sub
 
 End Class

@@ -2,11 +2,13 @@ Public Class MenuTests
 
     <Fact>
     Public Sub OpenBringsASavedWillBack()
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".rtf")
+        Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
+        Dim path As String = IO.Path.Combine(folder, "will.rtf")
         Dim saved As New RichTextBox With {.Text = "The will that was saved."}
         saved.SaveFile(path, RichTextBoxStreamType.RichText)
         UI.Run(Sub()
                    Dim form = UI.StartMain()
+                   form.OpenFileDialog1.InitialDirectory = folder
                    form.OpenFileDialog1.FileName = path
                    form.OpenToolStripMenuItem1.PerformClick()
                    UI.Pump()
@@ -14,7 +16,7 @@ Public Class MenuTests
                    Assert.True(UI.Field(form, "readFromFile"))
                    Assert.Same(form.FinishedTab, form.TabControl1.SelectedTab)
                End Sub)
-        IO.File.Delete(path)
+        IO.Directory.Delete(folder, True)
     End Sub
 
     <Fact>

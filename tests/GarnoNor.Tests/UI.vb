@@ -28,13 +28,14 @@ Public Module UI
                                      Next
                                  End Sub)
         worker.SetApartmentState(ApartmentState.STA)
+        worker.IsBackground = True
         Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(GarnoNor.My.Resources.RKSoftware, False)
         Shown.Clear()
         Answers.Clear()
         seen.Clear()
         handled.Clear()
         worker.Start()
-        worker.Join()
+        If Not worker.Join(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The form did not finish.")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
