@@ -362,9 +362,10 @@ Partial Public Class Main
     ''' field keeps it.
     ''' </summary>
     Private Sub firstField(ByVal field As Control)
-        If ActiveControl Is TabControl1 AndAlso field.CanFocus Then
-            field.Focus()
-        End If
+        ' The page is shown only after its Enter, so the focus moves once it is.
+        BeginInvoke(New MethodInvoker(Sub()
+                                          If ActiveControl Is TabControl1 Then field.Focus()
+                                      End Sub))
     End Sub
 
     ''' <summary>
