@@ -676,15 +676,12 @@ Partial Public Class Main
 
     ''' <summary>
     ''' Activation through the program's own dialogs. Zero or less leaves the form as the
-    ''' activated branch of Main_Shown does; a refusal is shown, and a cancel (98) changes nothing.
+    ''' activated branch of Main_Shown does (showActivated); a refusal is shown, and a cancel (98) changes nothing.
     ''' </summary>
     Private Sub btnActivate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActivate.Click
         Dim rc As Short = DNA_ProtectionOk_source()
         If rc <= 0 Then
-            swActivated = True
-            lastWillRTB.ReadOnly = False
-            btnPrint.Enabled = True
-            btnActivate.Visible = False
+            showActivated()
         ElseIf rc <> 98 Then
             MessageBox.Show(DNA_INT.DNA_Error(rc), "Product Activation", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If

@@ -648,16 +648,23 @@ Partial Public Class Main
                 swActivated = False
                 btnPrint.Enabled = False
             Else
-                swActivated = True
-                lastWillRTB.ReadOnly = False
-                btnPrint.Enabled = True
-                btnActivate.Visible = False
+                showActivated()
             End If
         ElseIf rc = 98 Then
             MessageBox.Show("Evaluation cancelled by User." & vbCrLf & "Program will now close", "GarnoNor Evaluation")
             End
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' The form as an activated copy shows it: the will editable, printing on, no Activate button.
+    ''' </summary>
+    Private Sub showActivated()
+        swActivated = True
+        lastWillRTB.ReadOnly = False
+        btnPrint.Enabled = True
+        btnActivate.Visible = False
     End Sub
 
 End Class
