@@ -1,17 +1,11 @@
-Imports System.Reflection
-
 Public Class GuidanceTests
-
-    Private Sub Hover(ByVal target As Control)
-        target.GetType().GetMethod("OnMouseHover", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
-    End Sub
 
     <Fact>
     Public Sub HoverSetsTheFieldsTooltip()
         UI.Run(Sub()
                    Dim form = UI.StartMain()
-                   Hover(form.witness2OccupationRTB)
-                   Hover(form.checkAyDataBtn)
+                   UI.Raise(form.witness2OccupationRTB, "OnMouseHover")
+                   UI.Raise(form.checkAyDataBtn, "OnMouseHover")
                    Assert.Equal(GarnoNor.My.Resources.TTPersonOccupation, form.AYFNTT.GetToolTip(form.witness2OccupationRTB))
                    Assert.Equal(GarnoNor.My.Resources.TTCreateWill, form.AYFNTT.GetToolTip(form.checkAyDataBtn))
                End Sub)

@@ -69,8 +69,8 @@ Public Module UI
     End Sub
 
     ' Lets the form handle what is waiting: events, timers, modal windows.
-    Public Sub Pump(Optional ByVal times As Integer = 20)
-        For i As Integer = 1 To times
+    Public Sub Pump()
+        For i As Integer = 1 To 20
             Application.DoEvents()
             Thread.Sleep(10)
         Next
@@ -87,7 +87,12 @@ Public Module UI
 
     ' A click as the user makes it, for controls that have no PerformClick.
     Public Sub Click(ByVal target As Control)
-        target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+        Raise(target, "OnClick")
+    End Sub
+
+    ' Raises a control's event through its protected On... method, as the user's action does.
+    Public Sub Raise(ByVal target As Control, ByVal onEvent As String)
+        target.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 
     ' Fills in every field that Create Will checks.
