@@ -51,13 +51,13 @@ Partial Class Help
         Me.OK_Button.Size = New System.Drawing.Size(67, 23)
         Me.OK_Button.TabIndex = 0
         Me.OK_Button.Text = "OK"
-        Me.OK_Button.Visible = False
+        Me.OK_Button.Visible = True
         '
         'aboutYouDlgRTB
         '
         Me.aboutYouDlgRTB.Location = New System.Drawing.Point(13, 13)
         Me.aboutYouDlgRTB.Name = "aboutYouDlgRTB"
-        Me.aboutYouDlgRTB.Size = New System.Drawing.Size(497, 290)
+        Me.aboutYouDlgRTB.Size = New System.Drawing.Size(497, 258)
         Me.aboutYouDlgRTB.TabIndex = 1
         Me.aboutYouDlgRTB.Text = ""
         '

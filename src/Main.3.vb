@@ -658,14 +658,8 @@ Partial Public Class Main
         showHelp()
     End Sub
 
-    ''' <summary>
-    ''' The Help dialog has no control box, so its OK button is shown, over the text, for the user
-    ''' to close it.
-    ''' </summary>
     Private Sub showHelp()
         Using helpDlg As New Help
-            helpDlg.OK_Button.Visible = True
-            helpDlg.TableLayoutPanel1.BringToFront()
             helpDlg.ShowDialog()
         End Using
     End Sub

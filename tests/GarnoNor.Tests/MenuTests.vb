@@ -70,10 +70,17 @@ Public Class MenuTests
     Public Sub HelpMenuShowsItsDialogs()
         UI.Run(Sub()
                    Dim form = UI.StartMain()
-                   form.AboutToolStripMenuItem1.PerformClick()
+                   Dim okClearOfText As Boolean
+                   UI.Answers.Enqueue(Sub(help)
+                                          Dim ok As Button = CType(help, GarnoNor.Help).OK_Button
+                                          okClearOfText = ok.Visible AndAlso Not CType(help, GarnoNor.Help).aboutYouDlgRTB.Bounds.IntersectsWith(ok.Parent.Bounds)
+                                          help.DialogResult = DialogResult.OK
+                                      End Sub)
                    form.ContentsToolStripMenuItem1.PerformClick()
+                   form.AboutToolStripMenuItem1.PerformClick()
                    form.SupportToolStripMenuItem.PerformClick()
-                   Assert.Equal({"About GarnoNor", "About You...", "Support: " & GarnoNor.My.Resources.SupportMsg}, UI.Shown)
+                   Assert.Equal({"About You...", "About GarnoNor", "Support: " & GarnoNor.My.Resources.SupportMsg}, UI.Shown)
+                   Assert.True(okClearOfText)
                End Sub)
     End Sub
 
