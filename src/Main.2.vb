@@ -223,14 +223,13 @@ Partial Public Class Main
             formatMyString(", I leave:", 10, , 60)
             formatMyString(splitString(2) + "of the residue of my estate." + vbCrLf + vbCrLf, 10, , 60)
             'display restrctions if any in the rtb with each name
-            formatMyString("Conditons:" + vbCrLf + vbCrLf, 10, , 40)
+            formatMyString("Conditions:" + vbCrLf + vbCrLf, 10, , 40)
             ' Only an exact match with the WillNoRestrictions resource counts as having no
             ' conditions; any other text, including a blank fourth part, is written out as a
             ' condition.
             If splitString(3).ToString <> My.Resources.WillNoRestrictions Then
                 formatMyString(splitString(3) + vbCrLf + vbCrLf, 10, , 60)
             Else
-                formatMyString("Conditions:" + vbCrLf, 10, , 40)
                 formatMyString(My.Resources.WillNoRestrictions + vbCrLf + vbCrLf, 10, , 60)
             End If
 

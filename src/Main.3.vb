@@ -402,12 +402,11 @@ Partial Public Class Main
             cremationRB.Focus()
         End If
 
-        'If the guardian data passes, go on to prepare the will
-        If guardianpassed = 6 Then
+        'If all the data passes, go on to prepare the will
+        If guardianpassed = 6 AndAlso passed = 12 Then
 
-            ' Only the guardian count decides whether the will is prepared. Six means all six
-            ' guardian fields are filled, or minor children is unchecked. The other checks above
-            ' show their messages but do not stop this call.
+            ' The will is prepared only when the twelve testator and executor fields are filled
+            ' and all six guardian fields are filled, or minor children is unchecked.
             Dim btn As Object = addBtn
             prepareWillBtn_Click(btn, e)
 

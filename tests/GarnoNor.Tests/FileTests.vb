@@ -15,7 +15,6 @@ Public Class FileTests
                    UI.Pump()
                    Assert.True(UI.Field(form, "FileSaved"))
                    Assert.Equal(path, UI.Field(form, "fileName"))
-                   IO.File.AppendAllText("/tmp/ui.log", "saved" & vbLf)
                    Dim saved As New RichTextBox()
                    saved.LoadFile(path, RichTextBoxStreamType.RichText)
                    Assert.Equal("My last will.", saved.Text.TrimEnd())

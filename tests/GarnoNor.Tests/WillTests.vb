@@ -30,6 +30,7 @@ Public Class WillTests
                    UI.Pump()
                    Assert.Equal({"Missing Information: Please enter your zip or postal code on the About You page.",
                                  "Missing Information: Please choose cremation or interment on the Body Disposal page."}, UI.Shown.Where(Function(m) m.StartsWith("Missing")))
+                   Assert.Equal("", form.lastWillRTB.Text)
                End Sub)
     End Sub
 
@@ -87,6 +88,8 @@ Public Class WillTests
                    Assert.Equal("25", form.totalAllocatedTB.Text)
                    UI.Click(form.checkAyDataBtn)
                    Assert.Contains("To: Cid  of:  6 Ash Row , I leave: 25% of the residue of my estate.", form.lastWillRTB.Text)
+                   Assert.Single(Text.RegularExpressions.Regex.Matches(form.lastWillRTB.Text, "Condit"))
+                   Assert.Contains("Conditions:", form.lastWillRTB.Text)
                End Sub)
     End Sub
 
