@@ -71,9 +71,9 @@ Public Class MenuTests
         UI.Run(Sub()
                    Dim form = UI.StartMain()
                    Dim okClearOfText As Boolean
-                   UI.Answers.Enqueue(Sub(help)
-                                          Dim ok As Button = CType(help, GarnoNor.Help).OK_Button
-                                          okClearOfText = ok.Visible AndAlso Not CType(help, GarnoNor.Help).aboutYouDlgRTB.Bounds.IntersectsWith(ok.Parent.Bounds)
+                   UI.Answers.Enqueue(Sub(dialog)
+                                          Dim help As GarnoNor.Help = CType(dialog, GarnoNor.Help)
+                                          okClearOfText = help.OK_Button.Visible AndAlso Not help.aboutYouDlgRTB.Bounds.IntersectsWith(help.OK_Button.Parent.Bounds)
                                           help.DialogResult = DialogResult.OK
                                       End Sub)
                    form.ContentsToolStripMenuItem1.PerformClick()
