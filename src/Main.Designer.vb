@@ -17,7 +17,7 @@ Partial Class Main
         Me.stateRTB = New System.Windows.Forms.RichTextBox
         Me.countryRTB = New System.Windows.Forms.RichTextBox
         Me.zipRTB = New System.Windows.Forms.RichTextBox
-        Me.Address2RTB = New System.Windows.Forms.RichTextBox
+        Me.cityRTB = New System.Windows.Forms.RichTextBox
         Me.AddressRTB1 = New System.Windows.Forms.RichTextBox
         Me.FullNameRTB = New System.Windows.Forms.RichTextBox
         Me.Label6 = New System.Windows.Forms.Label
@@ -49,7 +49,7 @@ Partial Class Main
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.otherWishesRTB = New System.Windows.Forms.RichTextBox
         Me.Label16 = New System.Windows.Forms.Label
-        Me.intermentCB = New System.Windows.Forms.RadioButton
+        Me.intermentRB = New System.Windows.Forms.RadioButton
         Me.cremationRB = New System.Windows.Forms.RadioButton
         Me.Label15 = New System.Windows.Forms.Label
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
@@ -118,7 +118,7 @@ Partial Class Main
         Me.primaryBeneficiaryAddressRTB = New System.Windows.Forms.RichTextBox
         Me.primaryBeneficiaryNameRTB = New System.Windows.Forms.RichTextBox
         Me.Label29 = New System.Windows.Forms.Label
-        Me.primaryBenficiaryRTB = New System.Windows.Forms.Label
+        Me.beneficiaryLabel = New System.Windows.Forms.Label
         Me.SimultaneousTab = New System.Windows.Forms.TabPage
         Me.simultaneousDeathRTB = New System.Windows.Forms.MaskedTextBox
         Me.clearSDFormBtn = New System.Windows.Forms.Button
@@ -142,7 +142,7 @@ Partial Class Main
         Me.Label34 = New System.Windows.Forms.Label
         Me.TestamentTab = New System.Windows.Forms.TabPage
         Me.clearTestamentFormBtn = New System.Windows.Forms.Button
-        Me.testamentRTBold = New System.Windows.Forms.RichTextBox
+        Me.testamentRTB = New System.Windows.Forms.RichTextBox
         Me.FinishedTab = New System.Windows.Forms.TabPage
         Me.lastWillRTB = New RichTextBoxPrintCtrl.RichTextBoxPrintCtrl.RichTextBoxPrintCtrl
         Me.checkAyDataBtn = New System.Windows.Forms.Button
@@ -194,7 +194,7 @@ Partial Class Main
         Me.SearchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.toolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.btnOK = New System.Windows.Forms.Button
+        Me.btnClose = New System.Windows.Forms.Button
         Me.ToolStripProgressBar1 = New System.Windows.Forms.ToolStripProgressBar
         Me.PrintDialog1 = New System.Windows.Forms.PrintDialog
         Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
@@ -205,7 +205,7 @@ Partial Class Main
         Me.openBtn = New System.Windows.Forms.Button
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox
         Me.HelpProvider1 = New System.Windows.Forms.HelpProvider
-        Me.AYFNTT = New System.Windows.Forms.ToolTip(Me.components)
+        Me.formToolTip = New System.Windows.Forms.ToolTip(Me.components)
         Me.PrintPreviewDialog1 = New System.Windows.Forms.PrintPreviewDialog
         Me.btnHelp = New System.Windows.Forms.Button
         Me.btnActivate = New System.Windows.Forms.Button
@@ -299,7 +299,7 @@ Partial Class Main
         Me.AboutYouTab.Controls.Add(Me.stateRTB)
         Me.AboutYouTab.Controls.Add(Me.countryRTB)
         Me.AboutYouTab.Controls.Add(Me.zipRTB)
-        Me.AboutYouTab.Controls.Add(Me.Address2RTB)
+        Me.AboutYouTab.Controls.Add(Me.cityRTB)
         Me.AboutYouTab.Controls.Add(Me.AddressRTB1)
         Me.AboutYouTab.Controls.Add(Me.FullNameRTB)
         Me.AboutYouTab.Controls.Add(Me.Label6)
@@ -355,14 +355,14 @@ Partial Class Main
         Me.zipRTB.TabIndex = 5
         Me.zipRTB.Text = ""
         '
-        'Address2RTB
+        'cityRTB
         '
-        Me.Address2RTB.Location = New System.Drawing.Point(118, 140)
-        Me.Address2RTB.Multiline = False
-        Me.Address2RTB.Name = "Address2RTB"
-        Me.Address2RTB.Size = New System.Drawing.Size(611, 20)
-        Me.Address2RTB.TabIndex = 2
-        Me.Address2RTB.Text = ""
+        Me.cityRTB.Location = New System.Drawing.Point(118, 140)
+        Me.cityRTB.Multiline = False
+        Me.cityRTB.Name = "cityRTB"
+        Me.cityRTB.Size = New System.Drawing.Size(611, 20)
+        Me.cityRTB.TabIndex = 2
+        Me.cityRTB.Text = ""
         '
         'AddressRTB1
         '
@@ -666,7 +666,7 @@ Partial Class Main
         '
         Me.GroupBox2.Controls.Add(Me.otherWishesRTB)
         Me.GroupBox2.Controls.Add(Me.Label16)
-        Me.GroupBox2.Controls.Add(Me.intermentCB)
+        Me.GroupBox2.Controls.Add(Me.intermentRB)
         Me.GroupBox2.Controls.Add(Me.cremationRB)
         Me.GroupBox2.Controls.Add(Me.Label15)
         Me.GroupBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -694,16 +694,16 @@ Partial Class Main
         Me.Label16.TabIndex = 3
         Me.Label16.Text = "Other Wishes:"
         '
-        'intermentCB
+        'intermentRB
         '
-        Me.intermentCB.AutoSize = True
-        Me.intermentCB.Location = New System.Drawing.Point(167, 29)
-        Me.intermentCB.Name = "intermentCB"
-        Me.intermentCB.Size = New System.Drawing.Size(78, 17)
-        Me.intermentCB.TabIndex = 1
-        Me.intermentCB.TabStop = True
-        Me.intermentCB.Text = "Interment"
-        Me.intermentCB.UseVisualStyleBackColor = True
+        Me.intermentRB.AutoSize = True
+        Me.intermentRB.Location = New System.Drawing.Point(167, 29)
+        Me.intermentRB.Name = "intermentRB"
+        Me.intermentRB.Size = New System.Drawing.Size(78, 17)
+        Me.intermentRB.TabIndex = 1
+        Me.intermentRB.TabStop = True
+        Me.intermentRB.Text = "Interment"
+        Me.intermentRB.UseVisualStyleBackColor = True
         '
         'cremationRB
         '
@@ -1304,7 +1304,7 @@ Partial Class Main
         Me.ResidueTab.Controls.Add(Me.primaryBeneficiaryAddressRTB)
         Me.ResidueTab.Controls.Add(Me.primaryBeneficiaryNameRTB)
         Me.ResidueTab.Controls.Add(Me.Label29)
-        Me.ResidueTab.Controls.Add(Me.primaryBenficiaryRTB)
+        Me.ResidueTab.Controls.Add(Me.beneficiaryLabel)
         Me.HelpProvider1.SetHelpNavigator(Me.ResidueTab, System.Windows.Forms.HelpNavigator.KeywordIndex)
         Me.ResidueTab.Location = New System.Drawing.Point(4, 40)
         Me.ResidueTab.Name = "ResidueTab"
@@ -1445,15 +1445,15 @@ Partial Class Main
         Me.Label29.TabIndex = 9
         Me.Label29.Text = "Address:"
         '
-        'primaryBenficiaryRTB
+        'beneficiaryLabel
         '
-        Me.primaryBenficiaryRTB.AutoSize = True
-        Me.primaryBenficiaryRTB.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.primaryBenficiaryRTB.Location = New System.Drawing.Point(3, 41)
-        Me.primaryBenficiaryRTB.Name = "primaryBenficiaryRTB"
-        Me.primaryBenficiaryRTB.Size = New System.Drawing.Size(74, 13)
-        Me.primaryBenficiaryRTB.TabIndex = 8
-        Me.primaryBenficiaryRTB.Text = "Beneficiary:"
+        Me.beneficiaryLabel.AutoSize = True
+        Me.beneficiaryLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.beneficiaryLabel.Location = New System.Drawing.Point(3, 41)
+        Me.beneficiaryLabel.Name = "beneficiaryLabel"
+        Me.beneficiaryLabel.Size = New System.Drawing.Size(74, 13)
+        Me.beneficiaryLabel.TabIndex = 8
+        Me.beneficiaryLabel.Text = "Beneficiary:"
         '
         'SimultaneousTab
         '
@@ -1685,7 +1685,7 @@ Partial Class Main
         '
         Me.TestamentTab.BackColor = System.Drawing.Color.Lavender
         Me.TestamentTab.Controls.Add(Me.clearTestamentFormBtn)
-        Me.TestamentTab.Controls.Add(Me.testamentRTBold)
+        Me.TestamentTab.Controls.Add(Me.testamentRTB)
         Me.HelpProvider1.SetHelpNavigator(Me.TestamentTab, System.Windows.Forms.HelpNavigator.KeywordIndex)
         Me.TestamentTab.Location = New System.Drawing.Point(4, 40)
         Me.TestamentTab.Name = "TestamentTab"
@@ -1705,14 +1705,14 @@ Partial Class Main
         Me.clearTestamentFormBtn.Text = "Clear All Fields"
         Me.clearTestamentFormBtn.UseVisualStyleBackColor = True
         '
-        'testamentRTBold
+        'testamentRTB
         '
-        Me.testamentRTBold.AcceptsTab = True
-        Me.testamentRTBold.Location = New System.Drawing.Point(16, 16)
-        Me.testamentRTBold.Name = "testamentRTBold"
-        Me.testamentRTBold.Size = New System.Drawing.Size(728, 322)
-        Me.testamentRTBold.TabIndex = 0
-        Me.testamentRTBold.Text = ""
+        Me.testamentRTB.AcceptsTab = True
+        Me.testamentRTB.Location = New System.Drawing.Point(16, 16)
+        Me.testamentRTB.Name = "testamentRTB"
+        Me.testamentRTB.Size = New System.Drawing.Size(728, 322)
+        Me.testamentRTB.TabIndex = 0
+        Me.testamentRTB.Text = ""
         '
         'FinishedTab
         '
@@ -2078,15 +2078,15 @@ Partial Class Main
         Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(129, 22)
         Me.AboutToolStripMenuItem.Text = "&About..."
         '
-        'btnOK
+        'btnClose
         '
-        Me.btnOK.Enabled = False
-        Me.btnOK.Location = New System.Drawing.Point(701, 486)
-        Me.btnOK.Name = "btnOK"
-        Me.btnOK.Size = New System.Drawing.Size(75, 23)
-        Me.btnOK.TabIndex = 5
-        Me.btnOK.Text = "&Close"
-        Me.btnOK.UseVisualStyleBackColor = True
+        Me.btnClose.Enabled = False
+        Me.btnClose.Location = New System.Drawing.Point(701, 486)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 23)
+        Me.btnClose.TabIndex = 5
+        Me.btnClose.Text = "&Close"
+        Me.btnClose.UseVisualStyleBackColor = True
         '
         'ToolStripProgressBar1
         '
@@ -2152,13 +2152,13 @@ Partial Class Main
         '
         Me.HelpProvider1.HelpNamespace = ""
         '
-        'AYFNTT
+        'formToolTip
         '
-        Me.AYFNTT.AutoPopDelay = 7500
-        Me.AYFNTT.InitialDelay = 50
-        Me.AYFNTT.IsBalloon = True
-        Me.AYFNTT.ReshowDelay = 100
-        Me.AYFNTT.ShowAlways = True
+        Me.formToolTip.AutoPopDelay = 7500
+        Me.formToolTip.InitialDelay = 50
+        Me.formToolTip.IsBalloon = True
+        Me.formToolTip.ReshowDelay = 100
+        Me.formToolTip.ShowAlways = True
         '
         'PrintPreviewDialog1
         '
@@ -2204,7 +2204,7 @@ Partial Class Main
         Me.Controls.Add(Me.openBtn)
         Me.Controls.Add(Me.saveBtn)
         Me.Controls.Add(Me.btnPrint)
-        Me.Controls.Add(Me.btnOK)
+        Me.Controls.Add(Me.btnClose)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Controls.Add(Me.TabControl1)
         Me.HelpButton = True

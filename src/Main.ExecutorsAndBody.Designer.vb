@@ -6,7 +6,7 @@ Partial Public Class Main
     Friend WithEvents SearchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents toolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents btnOK As System.Windows.Forms.Button
+    Friend WithEvents btnClose As System.Windows.Forms.Button
     Friend WithEvents stateRTB As System.Windows.Forms.RichTextBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
@@ -32,7 +32,7 @@ Partial Public Class Main
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents otherWishesRTB As System.Windows.Forms.RichTextBox
     Friend WithEvents Label16 As System.Windows.Forms.Label
-    Friend WithEvents intermentCB As System.Windows.Forms.RadioButton
+    Friend WithEvents intermentRB As System.Windows.Forms.RadioButton
     Friend WithEvents cremationRB As System.Windows.Forms.RadioButton
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents secondaryGuardianOccupationRTB As System.Windows.Forms.RichTextBox

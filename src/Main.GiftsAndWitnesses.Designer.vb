@@ -27,7 +27,7 @@ Partial Class Main
     Friend WithEvents primaryBeneficiaryAddressRTB As System.Windows.Forms.RichTextBox
     Friend WithEvents primaryBeneficiaryNameRTB As System.Windows.Forms.RichTextBox
     Friend WithEvents Label29 As System.Windows.Forms.Label
-    Friend WithEvents primaryBenficiaryRTB As System.Windows.Forms.Label
+    Friend WithEvents beneficiaryLabel As System.Windows.Forms.Label
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents Label32 As System.Windows.Forms.Label
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
@@ -44,7 +44,7 @@ Partial Class Main
     Friend WithEvents Label35 As System.Windows.Forms.Label
     Friend WithEvents witness1NameRTB As System.Windows.Forms.RichTextBox
     Friend WithEvents Label34 As System.Windows.Forms.Label
-    Friend WithEvents testamentRTBold As System.Windows.Forms.RichTextBox
+    Friend WithEvents testamentRTB As System.Windows.Forms.RichTextBox
     Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
     Friend WithEvents btnPrint As System.Windows.Forms.Button
 

@@ -19,74 +19,74 @@ Partial Public Class Main
     ''' </summary>
     Private Sub clearAllSGBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearAllSGBtn.MouseHover
         myTTText = My.Resources.TTClearForm
-        Me.AYFNTT.SetToolTip(Me.clearAllSGBtn, myTTText)
+        Me.formToolTip.SetToolTip(Me.clearAllSGBtn, myTTText)
     End Sub
 
     Private Sub clearGGForm_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearGGForm.MouseHover
         myTTText = My.Resources.TTClearForm
-        Me.AYFNTT.SetToolTip(Me.clearGGForm, myTTText)
+        Me.formToolTip.SetToolTip(Me.clearGGForm, myTTText)
     End Sub
 
     Private Sub clearResidueBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearResidueBtn.MouseHover
         myTTText = My.Resources.TTClearForm
-        Me.AYFNTT.SetToolTip(Me.clearResidueBtn, myTTText)
+        Me.formToolTip.SetToolTip(Me.clearResidueBtn, myTTText)
     End Sub
 
     Private Sub clearSDFormBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearSDFormBtn.MouseHover
         myTTText = My.Resources.TTClearForm
-        Me.AYFNTT.SetToolTip(Me.clearSDFormBtn, myTTText)
+        Me.formToolTip.SetToolTip(Me.clearSDFormBtn, myTTText)
     End Sub
 
     Private Sub clearWitnessesFormBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearWitnessesFormBtn.MouseHover
         myTTText = My.Resources.TTClearForm
-        Me.AYFNTT.SetToolTip(Me.clearWitnessesFormBtn, myTTText)
+        Me.formToolTip.SetToolTip(Me.clearWitnessesFormBtn, myTTText)
     End Sub
 
     Private Sub clearTestamentFormBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearTestamentFormBtn.MouseHover
         myTTText = My.Resources.TTClearForm
-        Me.AYFNTT.SetToolTip(Me.clearTestamentFormBtn, myTTText)
+        Me.formToolTip.SetToolTip(Me.clearTestamentFormBtn, myTTText)
     End Sub
 
     Private Sub clearSGBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearSGBtn.MouseHover
         myTTText = My.Resources.TTClearFields
-        Me.AYFNTT.SetToolTip(Me.clearSGBtn, myTTText)
+        Me.formToolTip.SetToolTip(Me.clearSGBtn, myTTText)
     End Sub
 
     Private Sub clearGGBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearGGBtn.MouseHover
         myTTText = My.Resources.TTClearFields
-        Me.AYFNTT.SetToolTip(Me.clearGGBtn, myTTText)
+        Me.formToolTip.SetToolTip(Me.clearGGBtn, myTTText)
     End Sub
 
     Private Sub clearEstateBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearEstateBtn.MouseHover
         myTTText = My.Resources.TTClearFields
-        Me.AYFNTT.SetToolTip(Me.clearEstateBtn, myTTText)
+        Me.formToolTip.SetToolTip(Me.clearEstateBtn, myTTText)
     End Sub
 
     Private Sub checkAyDataBtn_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles checkAyDataBtn.MouseHover
         myTTText = My.Resources.TTCreateWill
-        Me.AYFNTT.SetToolTip(Me.checkAyDataBtn, myTTText)
+        Me.formToolTip.SetToolTip(Me.checkAyDataBtn, myTTText)
     End Sub
 
     Private Sub openBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openBtn.MouseHover
         myTTText = My.Resources.TTOpenWill
-        Me.AYFNTT.SetToolTip(Me.openBtn, myTTText)
+        Me.formToolTip.SetToolTip(Me.openBtn, myTTText)
 
     End Sub
 
     Private Sub btnHelp_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.MouseHover
         myTTText = My.Resources.TTPageHelp
-        Me.AYFNTT.SetToolTip(Me.btnHelp, myTTText)
+        Me.formToolTip.SetToolTip(Me.btnHelp, myTTText)
     End Sub
 
     Private Sub saveBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveBtn.MouseHover
         myTTText = My.Resources.TTSaveWill
-        Me.AYFNTT.SetToolTip(Me.saveBtn, myTTText)
+        Me.formToolTip.SetToolTip(Me.saveBtn, myTTText)
 
     End Sub
 
     Private Sub btnPrint_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.MouseHover
         myTTText = My.Resources.TTPrintWill
-        Me.AYFNTT.SetToolTip(Me.btnPrint, myTTText)
+        Me.formToolTip.SetToolTip(Me.btnPrint, myTTText)
     End Sub
 
     ''' <summary>
@@ -94,132 +94,132 @@ Partial Public Class Main
     ''' </summary>
     Private Sub addGift_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addBtn.MouseHover, addGeneralBtn.MouseHover
         myTTText = My.Resources.TTAddGift
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub addEstateBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addEstateBtn.MouseHover
         myTTText = My.Resources.TTAddEstate
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub ageRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ageRTB.MouseHover
         myTTText = My.Resources.TTAge
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub anatomicalCB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles anatomicalCB.MouseHover
         myTTText = My.Resources.TTAnatomical
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub anyCB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles anyCB.MouseHover
         myTTText = My.Resources.TTAnyOrgans
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub organCB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles heartCB.MouseHover, liverCB.MouseHover, lungsCB.MouseHover, bonesCB.MouseHover, eyesCB.MouseHover, kidneyCB.MouseHover
         myTTText = My.Resources.TTOrgan
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub lists_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles beneficiariesLB.MouseHover, generalGiftLB.MouseHover, specificGiftsLB.MouseHover
         myTTText = My.Resources.TTList
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub clearPage_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearAYBtn.MouseHover, clearBDFormBtn.MouseHover, clearExecFormBtn.MouseHover, clearMCBtn.MouseHover
         myTTText = My.Resources.TTClearForm
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub FullNameRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullNameRTB.MouseHover
         myTTText = My.Resources.TTFullName
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub AddressRTB1_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddressRTB1.MouseHover
         myTTText = My.Resources.TTAddress
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
-    Private Sub Address2RTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Address2RTB.MouseHover
+    Private Sub cityRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cityRTB.MouseHover
         myTTText = My.Resources.TTCity
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub stateRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stateRTB.MouseHover
         myTTText = My.Resources.TTState
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub countryRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles countryRTB.MouseHover
         myTTText = My.Resources.TTCountry
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub zipRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zipRTB.MouseHover
         myTTText = My.Resources.TTZip
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub cremationRB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cremationRB.MouseHover
         myTTText = My.Resources.TTCremation
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
-    Private Sub intermentCB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles intermentCB.MouseHover
+    Private Sub intermentRB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles intermentRB.MouseHover
         myTTText = My.Resources.TTInterment
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub otherWishesRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles otherWishesRTB.MouseHover
         myTTText = My.Resources.TTOtherWishes
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub gift_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles specificGiftRTB.MouseHover, generalGift.MouseHover
         myTTText = My.Resources.TTGift
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub beneficiaryName_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles specificGiftBeneficiaryRTB.MouseHover, generalGiftBeneficiaryRTB.MouseHover, primaryBeneficiaryNameRTB.MouseHover
         myTTText = My.Resources.TTBeneficiaryName
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub beneficiaryAddress_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles specificGiftAddressRTB.MouseHover, generalGiftAddressRTB.MouseHover, primaryBeneficiaryAddressRTB.MouseHover
         myTTText = My.Resources.TTBeneficiaryAddress
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub percentageResidue_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles percentageResidue.MouseHover
         myTTText = My.Resources.TTPercentage
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub simultaneousDeathRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles simultaneousDeathRTB.MouseHover
         myTTText = My.Resources.TTSimultaneousDeath
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
-    Private Sub testamentRTBold_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testamentRTBold.MouseHover
+    Private Sub testamentRTB_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testamentRTB.MouseHover
         myTTText = My.Resources.TTTestament
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub personName_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles primaryExecutorRTB.MouseHover, secondaryExecutorRTB.MouseHover, primaryGuardianRTB.MouseHover, secondaryGuardianRTB.MouseHover, witness1NameRTB.MouseHover, witness2NameRTB.MouseHover
         myTTText = My.Resources.TTPersonName
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub personAddress_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles primaryExecutorAddressRTB.MouseHover, secondaryExecutorAddressRTB.MouseHover, primaryGuardianAddressRTB.MouseHover, secondaryGuardianAddressRTB.MouseHover, witness1AddressRTB.MouseHover, witness2AddressRTB.MouseHover
         myTTText = My.Resources.TTPersonAddress
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
     Private Sub personOccupation_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles primaryExecutorOccupationRTB.MouseHover, secondaryExecutorOccupationRTB.MouseHover, primaryGuardianOccupationRTB.MouseHover, secondaryGuardianOccupationRTB.MouseHover, witness1OccupationRTB.MouseHover, witness2OccupationRTB.MouseHover
         myTTText = My.Resources.TTPersonOccupation
-        Me.AYFNTT.SetToolTip(CType(sender, Control), myTTText)
+        Me.formToolTip.SetToolTip(CType(sender, Control), myTTText)
     End Sub
 
 #End Region
@@ -289,7 +289,7 @@ Partial Public Class Main
     ''' <summary>
     ''' Over a list or a long text, the control takes the focus so that the wheel scrolls it.
     ''' </summary>
-    Private Sub scrollable_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles beneficiariesLB.MouseEnter, generalGiftLB.MouseEnter, introductionRTB.MouseEnter, otherWishesRTB.MouseEnter, specificGiftsLB.MouseEnter, testamentRTBold.MouseEnter
+    Private Sub scrollable_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles beneficiariesLB.MouseEnter, generalGiftLB.MouseEnter, introductionRTB.MouseEnter, otherWishesRTB.MouseEnter, specificGiftsLB.MouseEnter, testamentRTB.MouseEnter
         CType(sender, Control).Focus()
     End Sub
 
@@ -350,7 +350,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub TestamentTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestamentTab.Enter
-        firstField(testamentRTBold)
+        firstField(testamentRTB)
     End Sub
 
     Private Sub FinishedTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FinishedTab.Enter
@@ -371,11 +371,11 @@ Partial Public Class Main
     ''' <summary>
     ''' The field being filled in stands out while it has the focus.
     ''' </summary>
-    Private Sub field_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullNameRTB.Enter, AddressRTB1.Enter, Address2RTB.Enter, zipRTB.Enter, primaryExecutorRTB.Enter, primaryExecutorAddressRTB.Enter, primaryExecutorOccupationRTB.Enter, secondaryExecutorRTB.Enter, secondaryExecutorAddressRTB.Enter, secondaryExecutorOccupationRTB.Enter
+    Private Sub field_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullNameRTB.Enter, AddressRTB1.Enter, cityRTB.Enter, zipRTB.Enter, primaryExecutorRTB.Enter, primaryExecutorAddressRTB.Enter, primaryExecutorOccupationRTB.Enter, secondaryExecutorRTB.Enter, secondaryExecutorAddressRTB.Enter, secondaryExecutorOccupationRTB.Enter
         CType(sender, Control).BackColor = Color.LightYellow
     End Sub
 
-    Private Sub field_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullNameRTB.Leave, AddressRTB1.Leave, Address2RTB.Leave, zipRTB.Leave, primaryExecutorRTB.Leave, primaryExecutorAddressRTB.Leave, primaryExecutorOccupationRTB.Leave, secondaryExecutorRTB.Leave, secondaryExecutorAddressRTB.Leave, secondaryExecutorOccupationRTB.Leave
+    Private Sub field_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullNameRTB.Leave, AddressRTB1.Leave, cityRTB.Leave, zipRTB.Leave, primaryExecutorRTB.Leave, primaryExecutorAddressRTB.Leave, primaryExecutorOccupationRTB.Leave, secondaryExecutorRTB.Leave, secondaryExecutorAddressRTB.Leave, secondaryExecutorOccupationRTB.Leave
         CType(sender, Control).BackColor = SystemColors.Window
     End Sub
 

@@ -226,11 +226,11 @@ Partial Public Class Main
         End If
 
         'your city
-        If Address2RTB.Text.ToString = "" Then
+        If cityRTB.Text.ToString = "" Then
             MessageBox.Show(My.Resources.DataCheckCityError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TabControl1.SelectTab(1)
-            If Address2RTB.CanFocus Then
-                Address2RTB.Focus()
+            If cityRTB.CanFocus Then
+                cityRTB.Focus()
             End If
         Else
             passed += 1
@@ -395,7 +395,7 @@ Partial Public Class Main
         End If
 
         'check to make sure the remains are disposed one way or the other
-        If cremationRB.Checked = False AndAlso intermentCB.Checked = False Then
+        If cremationRB.Checked = False AndAlso intermentRB.Checked = False Then
             ' Choosing either cremation or interment satisfies this check.
             MessageBox.Show(My.Resources.DataCheckRemainsDisposalError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
@@ -433,7 +433,7 @@ Partial Public Class Main
         btnPrint.Enabled = False ' don't print anything just yet
         saveBtn.Enabled = True
         openBtn.Enabled = True
-        btnOK.Enabled = True
+        btnClose.Enabled = True
 
         'Hide the first-run OK button
         OKBtn.Enabled = False
@@ -442,7 +442,7 @@ Partial Public Class Main
     End Sub
 
 
-    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click, ExitToolStripMenuItem1.Click, ExitToolStripMenuItem.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click, ExitToolStripMenuItem1.Click, ExitToolStripMenuItem.Click
         '-- This is for the quit button --
 
         'Save the file if it ain't been noted as bein saved yet

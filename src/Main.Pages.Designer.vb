@@ -21,7 +21,7 @@ Partial Class Main
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Address2RTB As System.Windows.Forms.RichTextBox
+    Friend WithEvents cityRTB As System.Windows.Forms.RichTextBox
     Friend WithEvents AddressRTB1 As System.Windows.Forms.RichTextBox
     Friend WithEvents FullNameRTB As System.Windows.Forms.RichTextBox
     Friend WithEvents zipRTB As System.Windows.Forms.RichTextBox

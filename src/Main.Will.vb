@@ -32,11 +32,11 @@ Partial Public Class Main
         formatMyString(FullNameRTB.Text.ToString + " of ", 10)
 
         formatMyString(AddressRTB1.Text.ToString + ", ", 10)
-        formatMyString(Address2RTB.Text.ToString + ", ", 10)
+        formatMyString(cityRTB.Text.ToString + ", ", 10)
         formatMyString(stateRTB.Text.ToString + ", ", 10)
         formatMyString(countryRTB.Text.ToString + ", ", 10)
         ' toDay.ToString follows the current culture's date format and includes the time of day.
-        formatMyString(zipRTB.Text.ToString + My.Resources.WillLastWill2 + Address2RTB.Text.ToString + " on " + toDay.ToString + vbCrLf + vbCrLf, 10)
+        formatMyString(zipRTB.Text.ToString + My.Resources.WillLastWill2 + cityRTB.Text.ToString + " on " + toDay.ToString + vbCrLf + vbCrLf, 10)
 
         formatMyString(My.Resources.effectiveLine, 10)
 
@@ -105,7 +105,7 @@ Partial Public Class Main
             formatMyString(My.Resources.WillCremation + vbCrLf, 10, , 40)
         End If
 
-        If intermentCB.Checked Then
+        If intermentRB.Checked Then
             formatMyString(My.Resources.WillInterment + vbCrLf, 10, , 40)
         End If
 
@@ -261,10 +261,10 @@ Partial Public Class Main
         formatMyString(My.Resources.myTestamentLine, 12, "BU", 0)
         ' An empty testament box writes WillNoTestament, so the section never appears with only
         ' its heading.
-        If testamentRTBold.Text.ToString = "" Then
+        If testamentRTB.Text.ToString = "" Then
             formatMyString(My.Resources.WillNoTestament + vbCrLf, 10, , 20)
         Else
-            formatMyString(testamentRTBold.Text.ToString + vbCrLf + vbCrLf, 10, , 20)
+            formatMyString(testamentRTB.Text.ToString + vbCrLf + vbCrLf, 10, , 20)
         End If
 
         formatMyString(My.Resources.witnessesLine, 12, "BU", 0)

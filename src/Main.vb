@@ -20,14 +20,14 @@ Partial Public Class Main
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents OKBtn As System.Windows.Forms.Button
     Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
-    Friend WithEvents AYFNTT As System.Windows.Forms.ToolTip
+    Friend WithEvents formToolTip As System.Windows.Forms.ToolTip
     Friend WithEvents PreferencesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TurnToolTipsOffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
     ''' <summary>
     ''' This control's type comes from the RichTextBoxPrintCtrl assembly, so the form will neither
-    ''' build nor load without a reference to it. It is a separate field from testamentRTBold, and
+    ''' build nor load without a reference to it. It is a separate field from testamentRTB, and
     ''' the two do not share content.
     ''' </summary>
     Friend WithEvents lastWillRTB As RichTextBoxPrintCtrl.RichTextBoxPrintCtrl.RichTextBoxPrintCtrl

@@ -6,8 +6,8 @@ Public Class GuidanceTests
                    Dim form = UI.StartMain()
                    UI.Raise(form.witness2OccupationRTB, "OnMouseHover")
                    UI.Raise(form.checkAyDataBtn, "OnMouseHover")
-                   Assert.Equal(GarnoNor.My.Resources.TTPersonOccupation, form.AYFNTT.GetToolTip(form.witness2OccupationRTB))
-                   Assert.Equal(GarnoNor.My.Resources.TTCreateWill, form.AYFNTT.GetToolTip(form.checkAyDataBtn))
+                   Assert.Equal(GarnoNor.My.Resources.TTPersonOccupation, form.formToolTip.GetToolTip(form.witness2OccupationRTB))
+                   Assert.Equal(GarnoNor.My.Resources.TTCreateWill, form.formToolTip.GetToolTip(form.checkAyDataBtn))
                End Sub)
     End Sub
 

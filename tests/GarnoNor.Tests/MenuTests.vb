@@ -25,11 +25,11 @@ Public Class MenuTests
                    Dim form = UI.StartMain()
                    UI.FillRequired(form)
                    form.witness1NameRTB.Text = "Gus"
-                   form.testamentRTBold.Text = "My words."
+                   form.testamentRTB.Text = "My words."
                    form.beneficiariesLB.Items.Add("Cid | 6 Ash Row | 25% | None.")
                    form.lastWillRTB.Text = "A will."
                    form.NewToolStripMenuItem1.PerformClick()
-                   For Each field As Control In {form.FullNameRTB, form.secondaryExecutorOccupationRTB, form.witness1NameRTB, form.testamentRTBold, form.lastWillRTB}
+                   For Each field As Control In {form.FullNameRTB, form.secondaryExecutorOccupationRTB, form.witness1NameRTB, form.testamentRTB, form.lastWillRTB}
                        Assert.Equal("", field.Text)
                    Next
                    Assert.False(form.cremationRB.Checked)
@@ -44,7 +44,7 @@ Public Class MenuTests
                    Assert.False(form.btnPrint.Enabled)
                    Assert.False(form.PrintToolStripMenuItem1.Enabled)
                    UI.FillRequired(form)
-                   form.testamentRTBold.Text = String.Join(vbCrLf, Enumerable.Repeat("I leave these words to my family.", 80))
+                   form.testamentRTB.Text = String.Join(vbCrLf, Enumerable.Repeat("I leave these words to my family.", 80))
                    UI.Click(form.checkAyDataBtn)
                    Dim pages As Integer = 0
                    AddHandler form.PrintDocument1.PrintPage, Sub(sender, e) pages += 1
@@ -95,7 +95,7 @@ Public Class MenuTests
                    Assert.False(second.OKBtn.Visible)
                    Assert.True(second.saveBtn.Enabled)
                    Assert.True(second.openBtn.Enabled)
-                   Assert.True(second.btnOK.Enabled)
+                   Assert.True(second.btnClose.Enabled)
                End Sub)
     End Sub
 

@@ -99,7 +99,7 @@ Public Module UI
     Public Sub FillRequired(ByVal form As GarnoNor.Main)
         form.FullNameRTB.Text = "Jane Doe"
         form.AddressRTB1.Text = "1 High Street"
-        form.Address2RTB.Text = "Springfield"
+        form.cityRTB.Text = "Springfield"
         form.stateRTB.Text = "Oregon"
         form.countryRTB.Text = "USA"
         form.zipRTB.Text = "97000"
