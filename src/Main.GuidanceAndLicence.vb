@@ -572,7 +572,7 @@ Partial Public Class Main
     End Function
 
     'Format the Text, Size and Indentation
-    Public Function formatMyString(ByRef X As String, ByRef PointSize As Integer, Optional ByRef Style As String = "R", Optional ByRef indent As Integer = 0) As String
+    Public Function formatMyString(ByRef myText As String, ByRef PointSize As Integer, Optional ByRef Style As String = "R", Optional ByRef indent As Integer = 0) As String
 
         ' With no selection, SelectedText inserts at the caret instead of replacing highlighted
         ' text.
@@ -591,10 +591,10 @@ Partial Public Class Main
             lastWillRTB.SelectionFont = New Drawing.Font("Arial", PointSize, Drawing.FontStyle.Bold)
         End If
 
-        lastWillRTB.SelectedText = X
+        lastWillRTB.SelectedText = myText
         ' Resetting the indent keeps text inserted after this from taking on the indent.
         lastWillRTB.SelectionIndent = 0
-        Return X
+        Return myText
     End Function
 
     'Get File Name.ext from combined path
