@@ -387,11 +387,11 @@ Partial Public Class Main
     End Sub
 
     Private Sub countryRTB_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles countryRTB.Leave
-        countryOfResidence = countryRTB.Text.ToString
+        countryOfResidence = countryRTB.Text
     End Sub
 
     Private Sub stateRTB_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stateRTB.Leave
-        stateOfResidence = stateRTB.Text.ToString
+        stateOfResidence = stateRTB.Text
     End Sub
 
 #End Region

@@ -16,17 +16,17 @@ Partial Public Class Main
         ' The the total amount of allocation so that it doesn't go over 100% and also handle
         'not being tyo far under 100%
 
-        Dim primaryBeneficiaryName As String = primaryBeneficiaryNameRTB.Text.ToString
-        Dim primaryBeneficiaryAddress As String = primaryBeneficiaryAddressRTB.Text.ToString
-        Dim priBenPercent As String = percentageResidue.Text.ToString
-        Dim purpose As String = residuePurposeRTB.Text.ToString
+        Dim primaryBeneficiaryName As String = primaryBeneficiaryNameRTB.Text
+        Dim primaryBeneficiaryAddress As String = primaryBeneficiaryAddressRTB.Text
+        Dim priBenPercent As String = percentageResidue.Text
+        Dim purpose As String = residuePurposeRTB.Text
 
         ' percentageError is a class field, so it is cleared at the start of every click.
         percentageError = False
 
         ' Check for Percentage variable is null (it'll be empty if there's no percentage in there)
 
-        If percentageResidue.Text.ToString <> "" Then
+        If percentageResidue.Text <> "" Then
             ' The text is converted to Integer implicitly. The result stays in the percentage
             ' field so the rollbacks and messages below can read it.
             percentage = percentageResidue.Text()
@@ -71,7 +71,7 @@ Partial Public Class Main
         ' if there is, percentageError will be True - you can add people without an allocation,
         'but you can't leave an allocation for more people than 100%
         If percentageError = False Then
-            If primaryBeneficiaryNameRTB.Text.ToString = "" Then
+            If primaryBeneficiaryNameRTB.Text = "" Then
                 'Take back the percentage counted for this entry since it isn't added
                 If priBenPercent <> "" Then
                     ' The share was already added to totalPercentage above before the name was
@@ -83,7 +83,7 @@ Partial Public Class Main
                 If primaryBeneficiaryNameRTB.CanFocus Then
                     primaryBeneficiaryNameRTB.Focus()
                 End If
-            ElseIf primaryBeneficiaryAddressRTB.Text.ToString = "" Then
+            ElseIf primaryBeneficiaryAddressRTB.Text = "" Then
                 'Take back the percentage counted for this entry since it isn't added
                 If priBenPercent <> "" Then
                     ' This is the same rollback as for a missing name: the share counted above is
@@ -94,7 +94,7 @@ Partial Public Class Main
                 If primaryBeneficiaryAddressRTB.CanFocus Then
                     primaryBeneficiaryAddressRTB.Focus()
                 End If
-            ElseIf percentageResidue.Text.ToString = "" Then
+            ElseIf percentageResidue.Text = "" Then
                 ' No share was counted when the percentage text is empty, so there is nothing to
                 ' roll back. An entry cannot be added without a percentage.
                 MessageBox.Show(My.Resources.BeneficiaryPercentageError, My.Resources.BeneficiaryErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -108,7 +108,7 @@ Partial Public Class Main
                 totalAllocatedTB.Text = totalPercentage
 
                 'Add No Restrictions message since there isn't one entered
-                If purpose.ToString = "" Then
+                If purpose = "" Then
                     ' An empty purpose is replaced by the RestrictionsMsg resource so every list
                     ' item has four parts, as "name | address | 25% | purpose".
                     purpose = My.Resources.RestrictionsMsg
@@ -202,7 +202,7 @@ Partial Public Class Main
         'Start with the testator's information
 
         'Your name
-        If FullNameRTB.Text.ToString = "" Then
+        If FullNameRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ' Errors in the testator's details select tab 1, executor errors tab 2 and guardian
             ' errors tab 4.
@@ -215,7 +215,7 @@ Partial Public Class Main
         End If
 
         'Your street address
-        If AddressRTB1.Text.ToString = "" Then
+        If AddressRTB1.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TabControl1.SelectTab(1)
             If AddressRTB1.CanFocus Then
@@ -226,7 +226,7 @@ Partial Public Class Main
         End If
 
         'your city
-        If cityRTB.Text.ToString = "" Then
+        If cityRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckCityError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TabControl1.SelectTab(1)
             If cityRTB.CanFocus Then
@@ -238,7 +238,7 @@ Partial Public Class Main
 
         'Your country
 
-        If countryRTB.Text.ToString = "" Then
+        If countryRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckCountryError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TabControl1.SelectTab(1)
             If countryRTB.CanFocus Then
@@ -249,7 +249,7 @@ Partial Public Class Main
         End If
 
         'Your state
-        If stateRTB.Text.ToString = "" Then
+        If stateRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckStateError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TabControl1.SelectTab(1)
             If stateRTB.CanFocus Then
@@ -261,7 +261,7 @@ Partial Public Class Main
 
         'your zip code
 
-        If zipRTB.Text.ToString = "" Then
+        If zipRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckZipError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TabControl1.SelectTab(1)
             zipRTB.Focus()
@@ -274,7 +274,7 @@ Partial Public Class Main
         ' Primary Executor
 
         'Primary Executor Name
-        If primaryExecutorRTB.Text.ToString = "" Then
+        If primaryExecutorRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckPrimaryExecutorNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TabControl1.SelectTab(2)
             primaryExecutorRTB.Focus()
@@ -283,7 +283,7 @@ Partial Public Class Main
         End If
 
         'Primary Executor street address
-        If primaryExecutorAddressRTB.Text.ToString = "" Then
+        If primaryExecutorAddressRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckPrimaryExecutorAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TabControl1.SelectTab(2)
             primaryExecutorAddressRTB.Focus()
@@ -293,7 +293,7 @@ Partial Public Class Main
 
         'Primary Executor Occupation
 
-        If primaryExecutorOccupationRTB.Text.ToString = "" Then
+        If primaryExecutorOccupationRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckPrimaryExecutorOccupationError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TabControl1.SelectTab(2)
             primaryExecutorOccupationRTB.Focus()
@@ -302,7 +302,7 @@ Partial Public Class Main
         End If
 
         'Secondary Executor Name
-        If secondaryExecutorRTB.Text.ToString = "" Then
+        If secondaryExecutorRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckSecondaryExecutorNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TabControl1.SelectTab(2)
             secondaryExecutorRTB.Focus()
@@ -311,7 +311,7 @@ Partial Public Class Main
         End If
 
         'Secondary Executor street address
-        If secondaryExecutorAddressRTB.Text.ToString = "" Then
+        If secondaryExecutorAddressRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckSecondaryExecutorAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TabControl1.SelectTab(2)
             secondaryExecutorAddressRTB.Focus()
@@ -320,7 +320,7 @@ Partial Public Class Main
         End If
 
         'Secondary Executor Occupation
-        If secondaryExecutorOccupationRTB.Text.ToString = "" Then
+        If secondaryExecutorOccupationRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckSecondaryExecutorOccupationError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TabControl1.SelectTab(2)
             secondaryExecutorOccupationRTB.Focus()
@@ -335,7 +335,7 @@ Partial Public Class Main
         If minorChildrenCB.Checked = True Then
 
             'Primary Guardian Name
-            If primaryGuardianRTB.Text.ToString = "" Then
+            If primaryGuardianRTB.Text = "" Then
                 ' Guardian fields are checked only when minorChildrenCB is checked. Each filled
                 ' field adds one, so all six must be filled to reach 6.
                 MessageBox.Show(My.Resources.DataCheckPrimaryGuardianNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -346,7 +346,7 @@ Partial Public Class Main
             End If
 
             'Primary Guardian Address
-            If primaryGuardianAddressRTB.Text.ToString = "" Then
+            If primaryGuardianAddressRTB.Text = "" Then
                 MessageBox.Show(My.Resources.DataCheckPrimaryGuardianAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 TabControl1.SelectTab(4)
                 primaryGuardianAddressRTB.Focus()
@@ -355,7 +355,7 @@ Partial Public Class Main
             End If
 
             'Primary Guardian Occupation
-            If primaryGuardianOccupationRTB.Text.ToString = "" Then
+            If primaryGuardianOccupationRTB.Text = "" Then
                 MessageBox.Show(My.Resources.DataCheckPrimaryGuardianOccupationError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 TabControl1.SelectTab(4)
                 primaryGuardianOccupationRTB.Focus()
@@ -364,7 +364,7 @@ Partial Public Class Main
             End If
 
             'Secondary Guardian Name
-            If secondaryGuardianRTB.Text.ToString = "" Then
+            If secondaryGuardianRTB.Text = "" Then
                 MessageBox.Show(My.Resources.DataCheckSecondaryGuardianNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 TabControl1.SelectTab(4)
                 secondaryGuardianRTB.Focus()
@@ -373,7 +373,7 @@ Partial Public Class Main
             End If
 
             'Secondary Guardian Address
-            If secondaryGuardianAddressRTB.Text.ToString = "" Then
+            If secondaryGuardianAddressRTB.Text = "" Then
                 MessageBox.Show(My.Resources.DataCheckSecondaryGuardianAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 TabControl1.SelectTab(4)
                 secondaryGuardianAddressRTB.Focus()
@@ -382,7 +382,7 @@ Partial Public Class Main
             End If
 
             'Secondary Guardian Occupation
-            If secondaryGuardianOccupationRTB.Text.ToString = "" Then
+            If secondaryGuardianOccupationRTB.Text = "" Then
                 MessageBox.Show(My.Resources.DataCheckSecondaryGuardianOccupationError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 TabControl1.SelectTab(4)
                 secondaryGuardianOccupationRTB.Focus()
@@ -504,13 +504,13 @@ Partial Public Class Main
     ''' splits, then empties the fields. An empty field gets a warning and nothing is listed.
     ''' </summary>
     Private Sub addGift(ByVal beneficiary As RichTextBox, ByVal address As RichTextBox, ByVal gift As RichTextBox, ByVal list As ListBox)
-        If beneficiary.Text.ToString = "" Then
+        If beneficiary.Text = "" Then
             MessageBox.Show(My.Resources.BeneficiaryNameError, My.Resources.BeneficiaryErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             beneficiary.Focus()
-        ElseIf address.Text.ToString = "" Then
+        ElseIf address.Text = "" Then
             MessageBox.Show(My.Resources.BeneficiaryAddressError, My.Resources.BeneficiaryErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             address.Focus()
-        ElseIf gift.Text.ToString = "" Then
+        ElseIf gift.Text = "" Then
             MessageBox.Show(My.Resources.GiftError, My.Resources.BeneficiaryErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             gift.Focus()
         Else

@@ -29,14 +29,14 @@ Partial Public Class Main
 
         formatMyString(My.Resources.WillLastWill, 10)
 
-        formatMyString(FullNameRTB.Text.ToString + " of ", 10)
+        formatMyString(FullNameRTB.Text + " of ", 10)
 
-        formatMyString(AddressRTB1.Text.ToString + ", ", 10)
-        formatMyString(cityRTB.Text.ToString + ", ", 10)
-        formatMyString(stateRTB.Text.ToString + ", ", 10)
-        formatMyString(countryRTB.Text.ToString + ", ", 10)
+        formatMyString(AddressRTB1.Text + ", ", 10)
+        formatMyString(cityRTB.Text + ", ", 10)
+        formatMyString(stateRTB.Text + ", ", 10)
+        formatMyString(countryRTB.Text + ", ", 10)
         ' toDay.ToString follows the current culture's date format and includes the time of day.
-        formatMyString(zipRTB.Text.ToString + My.Resources.WillLastWill2 + cityRTB.Text.ToString + " on " + toDay.ToString + vbCrLf + vbCrLf, 10)
+        formatMyString(zipRTB.Text + My.Resources.WillLastWill2 + cityRTB.Text + " on " + toDay.ToString + vbCrLf + vbCrLf, 10)
 
         formatMyString(My.Resources.effectiveLine, 10)
 
@@ -52,11 +52,11 @@ Partial Public Class Main
         formatMyString(My.Resources.WillPrimExec, 10)
 
 
-        formatMyString(primaryExecutorRTB.Text.ToString + ", " + "of " + primaryExecutorAddressRTB.Text.ToString + ". Occupation: " + primaryExecutorOccupationRTB.Text.ToString + "." + vbCrLf, 10, , 40)
+        formatMyString(primaryExecutorRTB.Text + ", " + "of " + primaryExecutorAddressRTB.Text + ". Occupation: " + primaryExecutorOccupationRTB.Text + "." + vbCrLf, 10, , 40)
 
         formatMyString(My.Resources.WillSecExec, 10)
 
-        formatMyString(secondaryExecutorRTB.Text.ToString + ", " + "of " + secondaryExecutorAddressRTB.Text.ToString + ". Occupation: " + secondaryExecutorOccupationRTB.Text.ToString + vbCrLf, 10, , 40)
+        formatMyString(secondaryExecutorRTB.Text + ", " + "of " + secondaryExecutorAddressRTB.Text + ". Occupation: " + secondaryExecutorOccupationRTB.Text + vbCrLf, 10, , 40)
 
 
         'Next the Remains line in bold
@@ -112,10 +112,10 @@ Partial Public Class Main
 
         ' Only a completely empty box skips the wishes section; text made only of spaces still
         ' produces the heading.
-        If otherWishesRTB.Text.ToString <> "" Then
+        If otherWishesRTB.Text <> "" Then
             formatMyString(My.Resources.WillOtherWishes, 10)
 
-            formatMyString(otherWishesRTB.Text.ToString + vbCrLf + vbCrLf, 10, , 40)
+            formatMyString(otherWishesRTB.Text + vbCrLf + vbCrLf, 10, , 40)
         End If
 
         'Guardian appointment
@@ -129,17 +129,17 @@ Partial Public Class Main
             ' Guardian details and the inheritance age are written only when minor children are
             ' indicated. The age field is inserted as entered, with no range check.
             formatMyString(My.Resources.WillPrimGuard + vbCrLf, 10, , 20)
-            formatMyString(primaryGuardianRTB.Text.ToString + " of ", 10, , 40)
-            formatMyString(primaryGuardianAddressRTB.Text.ToString + ". Occupation: ", 10, , 40)
-            formatMyString(primaryGuardianOccupationRTB.Text.ToString + "." + vbCrLf, 10, , 40)
+            formatMyString(primaryGuardianRTB.Text + " of ", 10, , 40)
+            formatMyString(primaryGuardianAddressRTB.Text + ". Occupation: ", 10, , 40)
+            formatMyString(primaryGuardianOccupationRTB.Text + "." + vbCrLf, 10, , 40)
             'secondary guardian appointment
             formatMyString(My.Resources.WillSecGuard + vbCrLf, 10, , 20)
-            formatMyString(secondaryGuardianRTB.Text.ToString + " of ", 10, , 40)
-            formatMyString(secondaryGuardianAddressRTB.Text.ToString + ". Occupation: ", 10, , 40)
-            formatMyString(secondaryGuardianOccupationRTB.Text.ToString + "." + vbCrLf + vbCrLf, 10, , 40)
+            formatMyString(secondaryGuardianRTB.Text + " of ", 10, , 40)
+            formatMyString(secondaryGuardianAddressRTB.Text + ". Occupation: ", 10, , 40)
+            formatMyString(secondaryGuardianOccupationRTB.Text + "." + vbCrLf + vbCrLf, 10, , 40)
             ' The inheritance age is appended straight after the WillInheritance text, so that
             ' resource must end where the number belongs.
-            formatMyString(My.Resources.WillInheritance + ageRTB.Text.ToString + "." + vbCrLf + vbCrLf, 10, , 20)
+            formatMyString(My.Resources.WillInheritance + ageRTB.Text + "." + vbCrLf + vbCrLf, 10, , 20)
         Else
             formatMyString(My.Resources.WillNoMinors + vbCrLf + vbCrLf, 10, , 20)
         End If
@@ -227,7 +227,7 @@ Partial Public Class Main
             ' Only an exact match with the WillNoRestrictions resource counts as having no
             ' conditions; any other text, including a blank fourth part, is written out as a
             ' condition.
-            If splitString(3).ToString <> My.Resources.WillNoRestrictions Then
+            If splitString(3) <> My.Resources.WillNoRestrictions Then
                 formatMyString(splitString(3) + vbCrLf + vbCrLf, 10, , 60)
             Else
                 formatMyString(My.Resources.WillNoRestrictions + vbCrLf + vbCrLf, 10, , 60)
@@ -247,10 +247,10 @@ Partial Public Class Main
         ' Only a completely empty field falls back to 31 days. Whatever else is entered is placed
         ' between WillBeneDie1 and WillBeneDie2 unchecked; a blank field gives WillBeneDie1 + "31"
         ' + WillBeneDie2.
-        If simultaneousDeathRTB.Text.ToString = "" Then
+        If simultaneousDeathRTB.Text = "" Then
             beneDieStr = beneDieStr + "31"
         Else
-            beneDieStr = beneDieStr + simultaneousDeathRTB.Text.ToString
+            beneDieStr = beneDieStr + simultaneousDeathRTB.Text
         End If
         beneDieStr = beneDieStr + My.Resources.WillBeneDie2
 
@@ -261,10 +261,10 @@ Partial Public Class Main
         formatMyString(My.Resources.myTestamentLine, 12, "BU", 0)
         ' An empty testament box writes WillNoTestament, so the section never appears with only
         ' its heading.
-        If testamentRTB.Text.ToString = "" Then
+        If testamentRTB.Text = "" Then
             formatMyString(My.Resources.WillNoTestament + vbCrLf, 10, , 20)
         Else
-            formatMyString(testamentRTB.Text.ToString + vbCrLf + vbCrLf, 10, , 20)
+            formatMyString(testamentRTB.Text + vbCrLf + vbCrLf, 10, , 20)
         End If
 
         formatMyString(My.Resources.witnessesLine, 12, "BU", 0)
@@ -272,14 +272,14 @@ Partial Public Class Main
         formatMyString(vbCrLf + My.Resources.WillTestatorSig, 10, , 20)
         ' The testator's name is taken from the same field used in the opening line, so both
         ' always match.
-        formatMyString(" " + FullNameRTB.Text.ToString + vbCrLf + vbCrLf, 10, , 20)
+        formatMyString(" " + FullNameRTB.Text + vbCrLf + vbCrLf, 10, , 20)
         formatMyString(My.Resources.WillTestatorSig2, 10, , 20)
         formatMyString(My.Resources.WillAttestation, 10, , 20)
 
         'The following option formats  the rtb to nicely output the witness this will solve the need to indent but still provide a good look. (bold names if entered)
 
 
-        If witness1NameRTB.Text.ToString = "" Then
+        If witness1NameRTB.Text = "" Then
             ' Which witness block is written depends only on the first witness's name. If it is
             ' blank, blank forms are printed for both witnesses, even if the second witness was
             ' filled in. If it is filled in, the second witness's fields are printed even when
@@ -297,14 +297,14 @@ Partial Public Class Main
         Else
             formatMyString(My.Resources.WillWitness1, 10, "BU", 20)
             ' Entered witness data is indented to 40, deeper than the blank-form lines at 20.
-            formatMyString(witness1NameRTB.Text.ToString + vbCrLf, 10, , 40)
-            formatMyString(witness1AddressRTB.Text.ToString + vbCrLf, 10, , 40)
-            formatMyString(witness1OccupationRTB.Text.ToString + vbCrLf + vbCrLf, 10, , 40)
+            formatMyString(witness1NameRTB.Text + vbCrLf, 10, , 40)
+            formatMyString(witness1AddressRTB.Text + vbCrLf, 10, , 40)
+            formatMyString(witness1OccupationRTB.Text + vbCrLf + vbCrLf, 10, , 40)
             formatMyString(My.Resources.WillWitnessSignature, 10, , 40)
             formatMyString(My.Resources.WillWitness2, 10, "BU", 20)
-            formatMyString(witness2NameRTB.Text.ToString + vbCrLf, 10, , 40)
-            formatMyString(witness2AddressRTB.Text.ToString + vbCrLf, 10, , 40)
-            formatMyString(witness2OccupationRTB.Text.ToString + vbCrLf + vbCrLf, 10, , 40)
+            formatMyString(witness2NameRTB.Text + vbCrLf, 10, , 40)
+            formatMyString(witness2AddressRTB.Text + vbCrLf, 10, , 40)
+            formatMyString(witness2OccupationRTB.Text + vbCrLf + vbCrLf, 10, , 40)
             formatMyString(My.Resources.WillWitnessSignature, 10, , 40)
         End If
 
