@@ -528,8 +528,6 @@ Partial Public Class Main
     Public Function readRegistry(ByRef myKeyName As String, ByRef keyValue As Integer) As Integer
         Dim rkSoftware As RegistryKey
         Dim keyDefault As Integer
-        Dim myKey As String
-        myKey = myKeyName
 
         ' Opened read-only, which is enough for GetValue; writeRegistry opens it writable.
         rkSoftware = Registry.CurrentUser.OpenSubKey(My.Resources.RKSoftware)

@@ -114,12 +114,8 @@ Partial Public Class Main
                     purpose = My.Resources.RestrictionsMsg
                 End If
 
-                'create variable to add to the listbox
-
-                specificGift = primaryBeneficiaryName & " | " & primaryBeneficiaryAddress & " | " & priBenPercent & "% | " & purpose
-
-                'Write this entry to the Specific Gifts list
-                beneficiariesLB.Items.Add(specificGift)
+                'Write this entry to the beneficiaries list
+                beneficiariesLB.Items.Add(primaryBeneficiaryName & " | " & primaryBeneficiaryAddress & " | " & priBenPercent & "% | " & purpose)
 
                 ' The inputs are cleared after the entry is listed. Its share stays counted in
                 ' totalPercentage.
@@ -407,8 +403,7 @@ Partial Public Class Main
 
             ' The will is prepared only when the twelve testator and executor fields are filled
             ' and all six guardian fields are filled, or minor children is unchecked.
-            Dim btn As Object = addBtn
-            prepareWillBtn_Click(btn, e)
+            prepareWillBtn_Click(sender, e)
 
         End If
 
@@ -451,9 +446,7 @@ Partial Public Class Main
 
             ' When FileSaved is False the save handler runs first. Close is called afterwards
             ' whatever that handler does, unless it throws.
-            Dim ans As Object = addBtn
-
-            SaveToolStripMenuItem1_Click(ans, e)
+            SaveToolStripMenuItem1_Click(sender, e)
         End If
 
         'Close the program
@@ -462,11 +455,8 @@ Partial Public Class Main
 
     Private Sub saveBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveBtn.Click
 
-        ' The save button reuses the menu save handler, with addBtn as sender, so both go through
-        ' one save path.
-        Dim save As Object = addBtn
-
-        SaveToolStripMenuItem1_Click(save, e)
+        ' The save button reuses the menu save handler, so both go through one save path.
+        SaveToolStripMenuItem1_Click(sender, e)
 
     End Sub
 

@@ -13,7 +13,6 @@ Partial Public Class Main
         Dim intIndex As Integer
         Dim tempStr As String
 
-        Dim myStr(20) As String 'create an array to hold string objects
         Dim beneDieStr As String
 
         ' Every press rebuilds the will from nothing. Without this Clear, the new text would be
@@ -311,12 +310,11 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' This forwards to SaveToolStripMenuItem1_Click with addBtn as the sender, so that handler
-    ''' never sees the control that was actually clicked.
+    ''' This forwards to SaveToolStripMenuItem1_Click.
     ''' </summary>
     Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        SaveToolStripMenuItem1_Click(addBtn, e)
+        SaveToolStripMenuItem1_Click(sender, e)
 
     End Sub
 End Class

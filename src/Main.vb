@@ -41,7 +41,6 @@ Partial Public Class Main
     ''' = operator treats Nothing and "" as equal, but calling a member such as Length on a Nothing
     ''' string throws NullReferenceException.
     ''' </summary>
-    Private specificGift As String
     Private myHeaderFont As String
     Private countryOfResidence As String
     Private stateOfResidence As String
