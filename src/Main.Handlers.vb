@@ -200,9 +200,7 @@ Partial Public Class Main
         'Your name
         If FullNameRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            ' Errors in the testator's details select tab 1, executor errors tab 2 and guardian
-            ' errors tab 4.
-            TabControl1.SelectTab(1)
+            TabControl1.SelectTab(AboutYouTab)
             If FullNameRTB.CanFocus Then
                 FullNameRTB.Focus()
             End If
@@ -213,7 +211,7 @@ Partial Public Class Main
         'Your street address
         If AddressRTB1.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            TabControl1.SelectTab(1)
+            TabControl1.SelectTab(AboutYouTab)
             If AddressRTB1.CanFocus Then
                 AddressRTB1.Focus()
             End If
@@ -224,7 +222,7 @@ Partial Public Class Main
         'your city
         If cityRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckCityError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            TabControl1.SelectTab(1)
+            TabControl1.SelectTab(AboutYouTab)
             If cityRTB.CanFocus Then
                 cityRTB.Focus()
             End If
@@ -236,7 +234,7 @@ Partial Public Class Main
 
         If countryRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckCountryError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            TabControl1.SelectTab(1)
+            TabControl1.SelectTab(AboutYouTab)
             If countryRTB.CanFocus Then
                 countryRTB.Focus()
             End If
@@ -247,7 +245,7 @@ Partial Public Class Main
         'Your state
         If stateRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckStateError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            TabControl1.SelectTab(1)
+            TabControl1.SelectTab(AboutYouTab)
             If stateRTB.CanFocus Then
                 stateRTB.Focus()
             End If
@@ -259,7 +257,7 @@ Partial Public Class Main
 
         If zipRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckZipError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            TabControl1.SelectTab(1)
+            TabControl1.SelectTab(AboutYouTab)
             zipRTB.Focus()
         Else
             passed += 1
@@ -272,7 +270,7 @@ Partial Public Class Main
         'Primary Executor Name
         If primaryExecutorRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckPrimaryExecutorNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            TabControl1.SelectTab(2)
+            TabControl1.SelectTab(ExecTab)
             primaryExecutorRTB.Focus()
         Else
             passed += 1
@@ -281,7 +279,7 @@ Partial Public Class Main
         'Primary Executor street address
         If primaryExecutorAddressRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckPrimaryExecutorAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            TabControl1.SelectTab(2)
+            TabControl1.SelectTab(ExecTab)
             primaryExecutorAddressRTB.Focus()
         Else
             passed += 1
@@ -291,7 +289,7 @@ Partial Public Class Main
 
         If primaryExecutorOccupationRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckPrimaryExecutorOccupationError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            TabControl1.SelectTab(2)
+            TabControl1.SelectTab(ExecTab)
             primaryExecutorOccupationRTB.Focus()
         Else
             passed += 1
@@ -300,7 +298,7 @@ Partial Public Class Main
         'Secondary Executor Name
         If secondaryExecutorRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckSecondaryExecutorNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            TabControl1.SelectTab(2)
+            TabControl1.SelectTab(ExecTab)
             secondaryExecutorRTB.Focus()
         Else
             passed += 1
@@ -309,7 +307,7 @@ Partial Public Class Main
         'Secondary Executor street address
         If secondaryExecutorAddressRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckSecondaryExecutorAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            TabControl1.SelectTab(2)
+            TabControl1.SelectTab(ExecTab)
             secondaryExecutorAddressRTB.Focus()
         Else
             passed += 1
@@ -318,7 +316,7 @@ Partial Public Class Main
         'Secondary Executor Occupation
         If secondaryExecutorOccupationRTB.Text = "" Then
             MessageBox.Show(My.Resources.DataCheckSecondaryExecutorOccupationError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            TabControl1.SelectTab(2)
+            TabControl1.SelectTab(ExecTab)
             secondaryExecutorOccupationRTB.Focus()
         Else
             passed += 1
@@ -335,7 +333,7 @@ Partial Public Class Main
                 ' Guardian fields are checked only when minorChildrenCB is checked. Each filled
                 ' field adds one, so all six must be filled to reach 6.
                 MessageBox.Show(My.Resources.DataCheckPrimaryGuardianNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                TabControl1.SelectTab(4)
+                TabControl1.SelectTab(MinorsTab)
                 primaryGuardianRTB.Focus()
             Else
                 guardianpassed += 1
@@ -344,7 +342,7 @@ Partial Public Class Main
             'Primary Guardian Address
             If primaryGuardianAddressRTB.Text = "" Then
                 MessageBox.Show(My.Resources.DataCheckPrimaryGuardianAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                TabControl1.SelectTab(4)
+                TabControl1.SelectTab(MinorsTab)
                 primaryGuardianAddressRTB.Focus()
             Else
                 guardianpassed += 1
@@ -353,7 +351,7 @@ Partial Public Class Main
             'Primary Guardian Occupation
             If primaryGuardianOccupationRTB.Text = "" Then
                 MessageBox.Show(My.Resources.DataCheckPrimaryGuardianOccupationError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                TabControl1.SelectTab(4)
+                TabControl1.SelectTab(MinorsTab)
                 primaryGuardianOccupationRTB.Focus()
             Else
                 guardianpassed += 1
@@ -362,7 +360,7 @@ Partial Public Class Main
             'Secondary Guardian Name
             If secondaryGuardianRTB.Text = "" Then
                 MessageBox.Show(My.Resources.DataCheckSecondaryGuardianNameError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                TabControl1.SelectTab(4)
+                TabControl1.SelectTab(MinorsTab)
                 secondaryGuardianRTB.Focus()
             Else
                 guardianpassed += 1
@@ -371,7 +369,7 @@ Partial Public Class Main
             'Secondary Guardian Address
             If secondaryGuardianAddressRTB.Text = "" Then
                 MessageBox.Show(My.Resources.DataCheckSecondaryGuardianAddressError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                TabControl1.SelectTab(4)
+                TabControl1.SelectTab(MinorsTab)
                 secondaryGuardianAddressRTB.Focus()
             Else
                 guardianpassed += 1
@@ -380,7 +378,7 @@ Partial Public Class Main
             'Secondary Guardian Occupation
             If secondaryGuardianOccupationRTB.Text = "" Then
                 MessageBox.Show(My.Resources.DataCheckSecondaryGuardianOccupationError, My.Resources.DataCheckErrorHdr, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                TabControl1.SelectTab(4)
+                TabControl1.SelectTab(MinorsTab)
                 secondaryGuardianOccupationRTB.Focus()
             Else
                 guardianpassed += 1
