@@ -145,7 +145,7 @@ Partial Class Main
         Me.testamentRTB = New System.Windows.Forms.RichTextBox
         Me.FinishedTab = New System.Windows.Forms.TabPage
         Me.lastWillRTB = New RichTextBoxPrintCtrl.RichTextBoxPrintCtrl.RichTextBoxPrintCtrl
-        Me.checkAyDataBtn = New System.Windows.Forms.Button
+        Me.createWillBtn = New System.Windows.Forms.Button
         Me.prepareWillBtn = New System.Windows.Forms.Button
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.FileToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -1718,7 +1718,7 @@ Partial Class Main
         '
         Me.FinishedTab.BackColor = System.Drawing.Color.Lavender
         Me.FinishedTab.Controls.Add(Me.lastWillRTB)
-        Me.FinishedTab.Controls.Add(Me.checkAyDataBtn)
+        Me.FinishedTab.Controls.Add(Me.createWillBtn)
         Me.FinishedTab.Controls.Add(Me.prepareWillBtn)
         Me.HelpProvider1.SetHelpNavigator(Me.FinishedTab, System.Windows.Forms.HelpNavigator.KeywordIndex)
         Me.FinishedTab.Location = New System.Drawing.Point(4, 40)
@@ -1739,14 +1739,14 @@ Partial Class Main
         Me.lastWillRTB.TabIndex = 14
         Me.lastWillRTB.Text = ""
         '
-        'checkAyDataBtn
+        'createWillBtn
         '
-        Me.checkAyDataBtn.Location = New System.Drawing.Point(634, 359)
-        Me.checkAyDataBtn.Name = "checkAyDataBtn"
-        Me.checkAyDataBtn.Size = New System.Drawing.Size(104, 23)
-        Me.checkAyDataBtn.TabIndex = 13
-        Me.checkAyDataBtn.Text = "Create Will"
-        Me.checkAyDataBtn.UseVisualStyleBackColor = True
+        Me.createWillBtn.Location = New System.Drawing.Point(634, 359)
+        Me.createWillBtn.Name = "createWillBtn"
+        Me.createWillBtn.Size = New System.Drawing.Size(104, 23)
+        Me.createWillBtn.TabIndex = 13
+        Me.createWillBtn.Text = "Create Will"
+        Me.createWillBtn.UseVisualStyleBackColor = True
         '
         'prepareWillBtn
         '

@@ -62,9 +62,9 @@ Partial Public Class Main
         Me.formToolTip.SetToolTip(Me.clearEstateBtn, myTTText)
     End Sub
 
-    Private Sub checkAyDataBtn_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles checkAyDataBtn.MouseHover
+    Private Sub createWillBtn_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles createWillBtn.MouseHover
         myTTText = My.Resources.TTCreateWill
-        Me.formToolTip.SetToolTip(Me.checkAyDataBtn, myTTText)
+        Me.formToolTip.SetToolTip(Me.createWillBtn, myTTText)
     End Sub
 
     Private Sub openBtn_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openBtn.MouseHover
@@ -354,7 +354,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub FinishedTab_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FinishedTab.Enter
-        firstField(checkAyDataBtn)
+        firstField(createWillBtn)
     End Sub
 
     ''' <summary>

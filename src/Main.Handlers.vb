@@ -190,7 +190,7 @@ Partial Public Class Main
     ''' click can show several message boxes, and the last failing field keeps the selected tab and
     ''' focus.
     ''' </summary>
-    Private Sub checkAyDataBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkAyDataBtn.Click
+    Private Sub createWillBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles createWillBtn.Click
 
         'Final passed variable to move on to the next step
         Dim passed As Integer = 0

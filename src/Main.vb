@@ -14,7 +14,7 @@ Partial Public Class Main
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents totalAllocatedTB As System.Windows.Forms.TextBox
     Friend WithEvents Label30 As System.Windows.Forms.Label
-    Friend WithEvents checkAyDataBtn As System.Windows.Forms.Button
+    Friend WithEvents createWillBtn As System.Windows.Forms.Button
     Friend WithEvents minorChildrenCB As System.Windows.Forms.CheckBox
     Friend WithEvents residuePurposeRTB As System.Windows.Forms.RichTextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label

@@ -5,9 +5,9 @@ Public Class GuidanceTests
         UI.Run(Sub()
                    Dim form = UI.StartMain()
                    UI.Raise(form.witness2OccupationRTB, "OnMouseHover")
-                   UI.Raise(form.checkAyDataBtn, "OnMouseHover")
+                   UI.Raise(form.createWillBtn, "OnMouseHover")
                    Assert.Equal(GarnoNor.My.Resources.TTPersonOccupation, form.formToolTip.GetToolTip(form.witness2OccupationRTB))
-                   Assert.Equal(GarnoNor.My.Resources.TTCreateWill, form.formToolTip.GetToolTip(form.checkAyDataBtn))
+                   Assert.Equal(GarnoNor.My.Resources.TTCreateWill, form.formToolTip.GetToolTip(form.createWillBtn))
                End Sub)
     End Sub
 

@@ -45,7 +45,7 @@ Public Class MenuTests
                    Assert.False(form.PrintToolStripMenuItem1.Enabled)
                    UI.FillRequired(form)
                    form.testamentRTB.Text = String.Join(vbCrLf, Enumerable.Repeat("I leave these words to my family.", 80))
-                   UI.Click(form.checkAyDataBtn)
+                   UI.Click(form.createWillBtn)
                    Dim pages As Integer = 0
                    AddHandler form.PrintDocument1.PrintPage, Sub(sender, e) pages += 1
                    form.PrintDocument1.Print()

@@ -5,7 +5,7 @@ Public Class WillTests
         UI.Run(Sub()
                    Dim form = UI.StartMain()
                    UI.FillRequired(form)
-                   UI.Click(form.checkAyDataBtn)
+                   UI.Click(form.createWillBtn)
                    UI.Pump()
                    Assert.Empty(UI.Shown)
                    Dim will As String = form.lastWillRTB.Text
@@ -26,7 +26,7 @@ Public Class WillTests
                    UI.FillRequired(form)
                    form.zipRTB.Clear()
                    form.cremationRB.Checked = False
-                   UI.Click(form.checkAyDataBtn)
+                   UI.Click(form.createWillBtn)
                    UI.Pump()
                    Assert.Equal({"Missing Information: Please enter your zip or postal code on the About You page.",
                                  "Missing Information: Please choose cremation or interment on the Body Disposal page."}, UI.Shown.Where(Function(m) m.StartsWith("Missing")))
@@ -50,7 +50,7 @@ Public Class WillTests
                    Assert.Equal({"Ann | 4 Elm Way | my watch"}, form.specificGiftsLB.Items.Cast(Of String))
                    Assert.Equal({"Bob | 5 Oak Way | 500 dollars"}, form.generalGiftLB.Items.Cast(Of String))
                    Assert.Equal("", form.specificGiftRTB.Text & form.generalGift.Text)
-                   UI.Click(form.checkAyDataBtn)
+                   UI.Click(form.createWillBtn)
                    Assert.Contains("I make the following specific gifts:", form.lastWillRTB.Text)
                    Assert.Contains("my watch", form.lastWillRTB.Text)
                    Assert.Contains("500 dollars", form.lastWillRTB.Text)
@@ -86,7 +86,7 @@ Public Class WillTests
                    UI.FillRequired(form)
                    AddShare(form, "Cid", "25")
                    Assert.Equal("25", form.totalAllocatedTB.Text)
-                   UI.Click(form.checkAyDataBtn)
+                   UI.Click(form.createWillBtn)
                    Assert.Contains("To: Cid  of:  6 Ash Row , I leave: 25% of the residue of my estate.", form.lastWillRTB.Text)
                    Assert.Single(Text.RegularExpressions.Regex.Matches(form.lastWillRTB.Text, "Condit"))
                    Assert.Contains("Conditions:", form.lastWillRTB.Text)
@@ -131,7 +131,7 @@ Public Class WillTests
                    form.secondaryGuardianAddressRTB.Text = "8 Cove Street"
                    form.secondaryGuardianOccupationRTB.Text = "Baker"
                    form.ageRTB.Text = "21"
-                   UI.Click(form.checkAyDataBtn)
+                   UI.Click(form.createWillBtn)
                    Dim will As String = form.lastWillRTB.Text
                    Assert.Contains("Eve of 7 Bay Street. Occupation: Nurse.", will)
                    Assert.Contains("Fay of 8 Cove Street. Occupation: Baker.", will)
@@ -150,7 +150,7 @@ Public Class WillTests
                    UI.Click(form.heartCB)
                    UI.Click(form.eyesCB)
                    Assert.False(form.anatomicalCB.Checked)
-                   UI.Click(form.checkAyDataBtn)
+                   UI.Click(form.createWillBtn)
                    Assert.Contains("I give the following organs for transplantation:", form.lastWillRTB.Text)
                    Assert.Contains("Heart.", form.lastWillRTB.Text)
                    UI.Click(form.heartCB)
@@ -160,7 +160,7 @@ Public Class WillTests
                    Assert.False(UI.Field(form, "transplantation"))
                    UI.Click(form.anatomicalCB)
                    Assert.False(form.anyCB.Checked)
-                   UI.Click(form.checkAyDataBtn)
+                   UI.Click(form.createWillBtn)
                    Assert.Contains("I give my body for anatomical, scientific or medical research.", form.lastWillRTB.Text)
                    Assert.DoesNotContain("transplantation", form.lastWillRTB.Text)
                End Sub)
