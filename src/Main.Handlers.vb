@@ -1,8 +1,6 @@
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    'Global variables for procedures in this file
-
 #Region " Laying on Hands "
 
 
@@ -36,7 +34,7 @@ Partial Public Class Main
                 percentageError = True
             End If
 
-            '  Make sure the first costasis doesn't happen
+            ' Make sure this share isn't over 100 on its own
             If percentage > 100 Then
                 ' Shares over 100 are rejected before totalPercentage is touched. Otherwise the
                 ' share is added only if the sum stays at or under 100. With a total of 60, an
