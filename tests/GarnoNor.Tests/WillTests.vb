@@ -30,6 +30,7 @@ Public Class WillTests
                    UI.Pump()
                    Assert.Equal({"Missing Information: Please enter your zip or postal code on the About You page.",
                                  "Missing Information: Please choose cremation or interment on the Body Disposal page."}, UI.Shown.Where(Function(m) m.StartsWith("Missing")))
+                   Assert.Same(form.AboutYouTab, form.TabControl1.SelectedTab)
                    Assert.Equal("", form.lastWillRTB.Text)
                End Sub)
     End Sub
